@@ -1,0 +1,51 @@
+Partial Class FrmDbfRowEdit
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txt_DSW_IDPLC As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_DSW_IDATE As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_DSW_SEX As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_DSW_NAT As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_DSW_OCP As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_DSW_SDATE As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_DSW_EDATE As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_DSW_DD As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_DSW_ROOZ As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_DSW_MAZ As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_DSW_MAH As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_DSW_MASH As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_DSW_TOTL As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_DSW_BIME As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_DSW_PRATE As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_DSW_BDATE As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TXT_PER_NATCOD As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents TXT_DSW_JOB As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents SUM_DSW_BIME As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents SUM_DSW_TOTL As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents SUM_DSW_MASH As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents SUM_DSW_MAH As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents SUM_DSW_MAZ As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents SUM_DSW_ROOZ As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents SUM_DSW_DD As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents lbl_DSW_YY As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_ID As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_MM As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_LISTNO As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_ID1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_FNAME As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_LNAME As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_DNAME As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_IDNO As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_IDPLC As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_IDATE As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_BDATE As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_SEX As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_NAT As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_OCP As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_SDATE As System.Windows.Forms.Label
+    Friend WithEvents lbl_DSW_EDATE As System.Windows.Forms.Label
+    Friend WithEvents Lbl_PER_NATCOD As System.Windows.Forms.Label
+    Friend WithEvents txt_DSW_ID1 As Namvar.Ctrl.MyToolTipFormatText
+End Class
