@@ -630,7 +630,7 @@ Partial Public Class DS_DBFDSKAR
         Public Event Kar_SpecRowDeleted As Kar_SpecRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub AddKar_SpecRow(ByVal row As Kar_SpecRow)
+        Public Overloads Sub AddKar_SpecRow(ByVal row As Kar_SpecRow)
             Me.Rows.Add(row)
         End Sub
         

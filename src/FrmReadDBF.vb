@@ -53,9 +53,9 @@ Public Class FrmReadDBF
 
     Private Sub btn_run_Update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_run_Update.Click
         DataGridView1.DataMember = ""
-        DataGridView1.DataSource = ""
+        DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
-        CustomGrid1.DataSource = ""
+        CustomGrid1.DataSource = Nothing
         Try
             Call ReadFromDBF()
 
@@ -509,9 +509,9 @@ Public Class FrmReadDBF
     Public Sub CreatDBFfromTextFile()
         ds.Clear()
         DataGridView1.DataMember = ""
-        DataGridView1.DataSource = ""
+        DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
-        CustomGrid1.DataSource = ""
+        CustomGrid1.DataSource = Nothing
         Try
             ' ReadFromTXT must run first because it fills CustomGrid1 with the structure that the
             ' tick step marks. ReadToDataSet then replaces dt with the text rows.
@@ -723,9 +723,9 @@ Public Class FrmReadDBF
     Public Sub CreatDBFfromText()
         ds.Clear()
         DataGridView1.DataMember = ""
-        DataGridView1.DataSource = ""
+        DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
-        CustomGrid1.DataSource = ""
+        CustomGrid1.DataSource = Nothing
         Try
             If RB_torrolor.Checked = True Then
 
@@ -1050,17 +1050,17 @@ Public Class FrmReadDBF
     ''' </summary>
     Private Sub RB_torrolor_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_torrolor.CheckedChanged
         DataGridView1.DataMember = ""
-        DataGridView1.DataSource = ""
+        DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
-        CustomGrid1.DataSource = ""
+        CustomGrid1.DataSource = Nothing
 
     End Sub
 
     Private Sub RB_Dskar_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_Dskar.CheckedChanged
         DataGridView1.DataMember = ""
-        DataGridView1.DataSource = ""
+        DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
-        CustomGrid1.DataSource = ""
+        CustomGrid1.DataSource = Nothing
 
     End Sub
     Private Sub row2txt(ByVal sotoon As String)
@@ -1131,9 +1131,9 @@ Public Class FrmReadDBF
     Private Sub LoadingTextFile()
 
         DataGridView1.DataMember = ""
-        DataGridView1.DataSource = ""
+        DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
-        CustomGrid1.DataSource = ""
+        CustomGrid1.DataSource = Nothing
         Try
             Dim ofd As New OpenFileDialog()
             ofd.Filter = "Text files (*.txt)|*.txt"
@@ -1506,9 +1506,9 @@ Public Class FrmReadDBF
 
     Private Sub RB_BMI_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_BMI.CheckedChanged
         DataGridView1.DataMember = ""
-        DataGridView1.DataSource = ""
+        DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
-        CustomGrid1.DataSource = ""
+        CustomGrid1.DataSource = Nothing
 
         If RB_BMI.Checked = True Then
             txtCSVFilePath.Text = "c:\bimeh\BMIPYROL.DBF"

@@ -23,7 +23,7 @@ Partial Class FrmViewHemayat
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.btn_exit = New System.Windows.Forms.Button
-        Me.txt_Hemayat = New Norrilor.Ctrl.MyToolTipFormatText
+        Me.txt_Hemayat = New Namvar.Ctrl.MyToolTipFormatText
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel
         Me.LinkLabel2 = New System.Windows.Forms.LinkLabel
         Me.LinkLabel3 = New System.Windows.Forms.LinkLabel
@@ -129,7 +129,7 @@ Partial Class FrmViewHemayat
 
     End Sub
     Friend WithEvents btn_exit As System.Windows.Forms.Button
-    Friend WithEvents txt_Hemayat As Norrilor.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_Hemayat As Namvar.Ctrl.MyToolTipFormatText
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel3 As System.Windows.Forms.LinkLabel

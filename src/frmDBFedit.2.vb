@@ -12,9 +12,9 @@ Partial Public Class frmDBFedit
         ' Unbind both grids and empty all three field lists first. A cancelled or rejected open
         ' then leaves an empty form instead of the previous file's data.
         DataGridView1.DataMember = ""
-        DataGridView1.DataSource = ""
+        DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
-        CustomGrid1.DataSource = ""
+        CustomGrid1.DataSource = Nothing
         MyCombobox1.Items.Clear()
         MyCombobox2.Items.Clear()
         MyCombobox3.Items.Clear()
@@ -34,7 +34,7 @@ Partial Public Class frmDBFedit
                 End If
             End If
         Catch ex As Exception
-            Norrilor.Ctrl.fMsgBox.Show(ex.Message)
+            Namvar.Ctrl.fMsgBox.Show(ex.Message)
         End Try
         ' Shows the record total after a slash, e.g. 25 records gives "/25". If the file dialog
         ' was cancelled, RecCount still holds the previous file's count.
@@ -73,7 +73,7 @@ Partial Public Class frmDBFedit
 
                 Else
                     btn_filename.Text = ""
-                    Norrilor.Ctrl.fMsgBox.Show("نام فایل نامعتبر است")
+                    Namvar.Ctrl.fMsgBox.Show("نام فایل نامعتبر است")
                     btn_delete.Enabled = False
                     btn_edit.Enabled = False
                     Btn_mohasebh.Enabled = False
@@ -137,7 +137,7 @@ Partial Public Class frmDBFedit
                     Next
 
                     If HasColumn = False Then
-                        Norrilor.Ctrl.fMsgBox.Show(String.Concat("فیلد : ", H_COLUMN, "  پیدا نشد"))
+                        Namvar.Ctrl.fMsgBox.Show(String.Concat("فیلد : ", H_COLUMN, "  پیدا نشد"))
                     End If
                 Next
 
@@ -206,7 +206,7 @@ Partial Public Class frmDBFedit
 
 
             If Not System.IO.File.Exists("ALFABET.SAL") Then
-                Norrilor.Ctrl.fMsgBox.Show("فایلALFABET.SALپیدا نشد")
+                Namvar.Ctrl.fMsgBox.Show("فایلALFABET.SALپیدا نشد")
                 Exit Sub
             End If
 
@@ -260,7 +260,7 @@ Partial Public Class frmDBFedit
                 Next
 
                 If HasColumn = False Then
-                    Norrilor.Ctrl.fMsgBox.Show(String.Concat("فیلد : ", H_COLUMN, "  پیدا نشد"))
+                    Namvar.Ctrl.fMsgBox.Show(String.Concat("فیلد : ", H_COLUMN, "  پیدا نشد"))
                 End If
             Next
 
@@ -356,7 +356,7 @@ Partial Public Class frmDBFedit
                 End If
             Next
         Catch ex As Exception
-            Norrilor.Ctrl.fMsgBox.Show(ex.Message)
+            Namvar.Ctrl.fMsgBox.Show(ex.Message)
         End Try
 
 

@@ -405,9 +405,9 @@ Partial Public Class frmDBFedit
 
     Private Sub loadCodeFordos()
         DataGridView1.DataMember = ""
-        DataGridView1.DataSource = ""
+        DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
-        CustomGrid1.DataSource = ""
+        CustomGrid1.DataSource = Nothing
         MyCombobox1.Items.Clear()
         MyCombobox2.Items.Clear()
         MyCombobox3.Items.Clear()
@@ -417,9 +417,9 @@ Partial Public Class frmDBFedit
             ReadAlfabetDBF()
 
             DataGridView1.DataMember = ""
-            DataGridView1.DataSource = ""
+            DataGridView1.DataSource = Nothing
             CustomGrid1.DataMember = ""
-            CustomGrid1.DataSource = ""
+            CustomGrid1.DataSource = Nothing
             MyCombobox1.Items.Clear()
             MyCombobox2.Items.Clear()
             MyCombobox3.Items.Clear()
@@ -466,7 +466,7 @@ Partial Public Class frmDBFedit
 
     Private Sub btnExcel_Click(sender As Object, e As EventArgs) Handles btnExcel.Click
 
-        Dim f As New Form1
+        Dim f As New FrmReadDBF
         f.ShowDialog()
 
     End Sub

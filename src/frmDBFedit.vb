@@ -22,8 +22,8 @@ Partial Public Class frmDBFedit
     ''' Starts as a comma and is public, so callers can change it.
     ''' </summary>
     Public sepCHAR As String = ","
-    Friend WithEvents MyCombobox3 As Norrilor.Ctrl.MyCombobox
-    Friend WithEvents MyCombobox1 As Norrilor.Ctrl.MyCombobox
+    Friend WithEvents MyCombobox3 As Namvar.Ctrl.MyCombobox
+    Friend WithEvents MyCombobox1 As Namvar.Ctrl.MyCombobox
     Public FileTextBimehKar As String
     ''' <summary>
     ''' Unlike the DataSets above, this starts as Nothing and must be assigned before use.
@@ -45,14 +45,14 @@ Partial Public Class frmDBFedit
     ''' Created without a table, this view holds no rows until its Table is set.
     ''' </summary>
     Private dv As New DataView
-    Friend WithEvents txt_torrolor As Norrilor.Ctrl.MyToolTipFormatText
-    Friend WithEvents txt_dskKar As Norrilor.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_torrolor As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents txt_dskKar As Namvar.Ctrl.MyToolTipFormatText
     Friend WithEvents btn_ins As System.Windows.Forms.Button
     Friend WithEvents btn_delete As System.Windows.Forms.Button
     Friend WithEvents btn_edit As System.Windows.Forms.Button
-    Friend WithEvents txt_Search As Norrilor.Ctrl.MyToolTipFormatText
-    Friend WithEvents MyCombobox2 As Norrilor.Ctrl.MyCombobox
-    Friend WithEvents Chk_BainReshteh As Norrilor.Ctrl.MyCheckBox
+    Friend WithEvents txt_Search As Namvar.Ctrl.MyToolTipFormatText
+    Friend WithEvents MyCombobox2 As Namvar.Ctrl.MyCombobox
+    Friend WithEvents Chk_BainReshteh As Namvar.Ctrl.MyCheckBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents lbl_tedad As System.Windows.Forms.Label
     Friend WithEvents BtnCHap As System.Windows.Forms.Button

@@ -1,0 +1,15 @@
+' Stand-in for Namvar.Ctrl.MyCheckBox, part of the author's control library that no registry
+' serves: a CheckBox that moves to the next control on Enter while EnterToTab is True.
+Public Class MyCheckBox
+    Inherits CheckBox
+
+    Public Property EnterToTab As Boolean
+
+    Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+        If EnterToTab AndAlso e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            Parent.SelectNextControl(Me, True, True, True, True)
+        End If
+        MyBase.OnKeyDown(e)
+    End Sub
+End Class
