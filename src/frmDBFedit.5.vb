@@ -34,10 +34,10 @@ Partial Public Class frmDBFedit
         ' Saving is allowed only while editing is enabled.
         If btn_edit.Enabled = False Then Exit Sub
 
-        ' Both checks read the first six characters of the button text, so a file name shorter
-        ' than six characters throws here. A TORROLOR export reads cells 0 to 26, so it needs at
-        ' least 27 columns.
-        If btn_filename.Text.ToUpper.Trim.Substring(0, 6) = "TORROLOR" And DataGridView1.ColumnCount < 27 Then
+        ' The checks read the first eight (TORROLOR) and six (DSKKAR) characters of the button
+        ' text, so a file name shorter than eight characters throws here. A TORROLOR export reads
+        ' cells 0 to 26, so it needs at least 27 columns.
+        If btn_filename.Text.ToUpper.Trim.Substring(0, 8) = "TORROLOR" And DataGridView1.ColumnCount < 27 Then
             fMsgBox.Show("ساختار فایل اشکال دارد")
             Exit Sub
         End If
@@ -50,7 +50,7 @@ Partial Public Class frmDBFedit
         SaveFileDialog1.Filter = "DBASE Files (*.dbf)|*.dbf"
         SaveFileDialog1.FileName = btn_filename.Text.Trim
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            If btn_filename.Text.ToUpper.Trim.Substring(0, 6) = "TORROLOR" Then
+            If btn_filename.Text.ToUpper.Trim.Substring(0, 8) = "TORROLOR" Then
 
                 ' These totals are reset to zero before each export so nothing from an earlier
                 ' export carries over.
@@ -258,9 +258,9 @@ Partial Public Class frmDBFedit
         If IsDBNull(dt) Then Exit Sub
         If dt.Rows.Count <= 0 Then Exit Sub
 
-        ' The edit form is chosen by the first six letters of the file name. A name matching
-        ' neither prefix edits nothing.
-        If btn_filename.Text.Substring(0, 6).ToUpper = "TORROLOR" Then EditOneRowTORROLOR()
+        ' The edit form is chosen by the first eight or six letters of the file name. A name
+        ' matching neither prefix edits nothing.
+        If btn_filename.Text.Substring(0, 8).ToUpper = "TORROLOR" Then EditOneRowTORROLOR()
         If btn_filename.Text.Substring(0, 6).ToUpper = "DSKKAR" Then EditOneRowDSKKAR()
 
 

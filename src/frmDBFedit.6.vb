@@ -11,10 +11,10 @@ Partial Public Class frmDBFedit
     Private Sub Save2csv(ByVal Tpofile As String)
         ' Export only runs while editing is enabled.
         If Not btn_edit.Enabled Then Exit Sub
-        ' The first six characters of the file name pick the layout. TORROLOR rows need at least 27
-        ' grid columns and DSKKAR rows at least 22. Substring(0, 6) requires the button text to be
-        ' at least six characters long.
-        If btn_filename.Text.ToUpper.Trim.Substring(0, 6) = "TORROLOR" And DataGridView1.ColumnCount < 27 Then
+        ' The first eight (TORROLOR) or six (DSKKAR) characters of the file name pick the layout.
+        ' TORROLOR rows need at least 27 grid columns and DSKKAR rows at least 22. Substring(0, 8)
+        ' requires the button text to be at least eight characters long.
+        If btn_filename.Text.ToUpper.Trim.Substring(0, 8) = "TORROLOR" And DataGridView1.ColumnCount < 27 Then
             fMsgBox.Show("ساختار فایل اشکال دارد") : Exit Sub
         End If
         If btn_filename.Text.ToUpper.Trim.Substring(0, 6) = "DSKKAR" And DataGridView1.ColumnCount < 22 Then
@@ -137,7 +137,7 @@ Partial Public Class frmDBFedit
         If dt.Rows.Count <= 0 Then Exit Sub
 
         ' The match is case-insensitive, so "torrolor" and "TORROLOR" choose the same layout.
-        If btn_filename.Text.Substring(0, 6).ToUpper = "TORROLOR" Then
+        If btn_filename.Text.Substring(0, 8).ToUpper = "TORROLOR" Then
             Save2csv("TORROLOR")
         End If
         If btn_filename.Text.Substring(0, 6).ToUpper = "DSKKAR" Then
@@ -225,7 +225,7 @@ Partial Public Class frmDBFedit
     Private Sub BtnCHap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCHap.Click
         ' Only the TORROLOR layout produces a printout. A DSKKAR file does nothing here.
         If DataGridView1.RowCount > 0 Then
-            If btn_filename.Text.ToUpper.Trim.Substring(0, 6) = "TORROLOR" Then
+            If btn_filename.Text.ToUpper.Trim.Substring(0, 8) = "TORROLOR" Then
                 PRINT_TORROLOR()
             End If
             If btn_filename.Text.ToUpper.Trim.Substring(0, 6) = "DSKKAR" Then
