@@ -1190,6 +1190,19 @@ Public Class FrmReadDBF
         End Try
 
     End Sub
+    ''' <summary>
+    ''' Reads the named table back from SQL Server into the grid, asking the name as Button7 does.
+    ''' </summary>
+    Private Sub BtnReadTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnReadTable.Click
+        TBFileName = InputBox("tbb", "نام جدول", TBFileName)
+
+        Try
+            ReadTable(TBFileName, "")
+        Catch ex As Exception
+            fMsgBox.Show(ex.Message)
+        End Try
+
+    End Sub
     Private Sub CreatTableInSQl(ByVal Sqlstring As String)
 
         Dim cnn As New System.Data.SqlClient.SqlConnection(Converter.strConn)

@@ -398,6 +398,9 @@ Partial Public Class frmDBFedit
         Next
         SplashScreenControl.SplashScreen.EndDisplay()
 
+        ' The SQL Server jobs connect with the text of the .Con file beside the program, when it exists.
+        If IO.File.Exists(ConfigPathname) Then strConn = IO.File.ReadAllText(ConfigPathname).Trim
+
         ' Data is loaded only after the splash has closed.
         loadCodeFordos()
     End Sub
