@@ -442,9 +442,9 @@ Private Structure FieldDescriptor
                             If IsNumber(strValue) Then
                                 'True, convert to numeric value
                                 If (strValue.IndexOf(".") > -1) Then
-                                    row(currentField) = Decimal.Parse(strValue)
+                                    row(currentField) = Decimal.Parse(strValue, Globalization.CultureInfo.InvariantCulture)
                                 Else
-                                    row(currentField) = Double.Parse(strValue)
+                                    row(currentField) = Double.Parse(strValue, Globalization.CultureInfo.InvariantCulture)
                                 End If
                             Else
                                 'Invalid data -> use default value (zero)
@@ -507,7 +507,7 @@ Private Structure FieldDescriptor
                             'Test for valid input
                             If IsNumber(strValue) Then
                                 'Convert to double value
-                                row(currentField) = Double.Parse(strValue)
+                                row(currentField) = Double.Parse(strValue, Globalization.CultureInfo.InvariantCulture)
                             Else
                                 'Invalid data -> use default value (zero)
                                 row(currentField) = 0.0F
