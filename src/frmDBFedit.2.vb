@@ -27,9 +27,9 @@ Partial Public Class frmDBFedit
             If dt IsNot Nothing Then
                 If Not IsDBNull(dt) Then
                     If dt.Rows.Count > 0 Then
-                        ' Select the first field only when the file has records and no field is
-                        ' selected yet.
-                        If MyCombobox2.SelectedIndex < 0 Then MyCombobox2.SelectedIndex = 0
+                        ' Select the first field only when the file has records, its fields are listed
+                        ' (a cancelled or refused open lists none) and no field is selected yet.
+                        If MyCombobox2.SelectedIndex < 0 And MyCombobox2.Items.Count > 0 Then MyCombobox2.SelectedIndex = 0
                     End If
                 End If
             End If
@@ -150,6 +150,9 @@ Partial Public Class frmDBFedit
                     row01.Cells.Item("Radif_RecordNumber").Value = RecCount
                     RecCount += 1
                 Next
+                ' Writing the numbers through the grid leaves the current row in edit; ending that edit
+                ' makes them, and the conversions below, the row's current values for the filter.
+                BindingContext(dt).EndCurrentEdit()
 
                 For i As Integer = 0 To struName.Count - 1
                     ' Each entry reads name - type - size - decimals - address, in the order of

@@ -271,7 +271,7 @@ Partial Public Class frmDBFedit
         If dt.Rows.Count <= 0 Then Exit Sub
         If fMsgBox.Show("آیا رکورد شماره  " & lbl_id.Text & "  حذف شود؟", "", MessageBoxButtons.YesNo, MessageBoxIcon.Stop) = System.Windows.Forms.DialogResult.Yes Then
             Dim row As DataGridViewRow = DataGridView1.CurrentRow
-            DataGridView1.Rows.Remove(row)
+            CType(row.DataBoundItem, DataRowView).Delete()
         End If
         ' The count label is refreshed from dt whether or not the user confirmed the delete.
         lbl_tedad.Text = "/" + dt.Rows.Count.ToString.Trim

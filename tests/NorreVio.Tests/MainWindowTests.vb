@@ -28,6 +28,17 @@ Public Class MainWindowTests
         Assert.Equal("شركت نمونه", Main.Cell(0, "DSK_NAME"))
         Assert.Equal("تهران ميدان آزادي", Main.Cell(0, "DSK_ADRS"))
         Assert.Equal("1234567890", Main.Cell(0, "DSK_ID"))
+
+        ' Any other name is refused, unless the search box holds the keyword: then it opens read-only.
+        Dim other As String = Main.CopyOf("TORROLOR01.DBF", "LIST.DBF")
+        Assert.Equal({": نام فایل نامعتبر است"}, Main.Open(other, Ui.Answer(DialogResult.OK)).Skip(1))
+        Assert.Equal("", Editor.btn_filename.Text)
+        Assert.False(Editor.BtnSaveDOSDBFFile.Enabled)
+        Ui.Run(Sub() Editor.txt_Search.Text = "نامور")
+        Main.Open(other)
+        Assert.Equal("/2", Editor.lbl_tedad.Text)
+        Assert.Equal("", Editor.txt_Search.Text)
+        Assert.False(Editor.btn_edit.Enabled)
     End Sub
 
     <Fact>
@@ -71,6 +82,12 @@ Public Class MainWindowTests
         Assert.Equal("""1234567890""", fields(0))
         Assert.Equal("""علي""", fields(5))
         Assert.Equal("""0012345679""", fields(26))
+
+        ' Any separator but a comma or a semicolon lists the two and writes nothing.
+        Dim refused As String = Path.Combine(Main.Folder, "refused.csv")
+        Dim windows = Ui.Run(Sub() Editor.BtnCSV.PerformClick(), Ui.ChooseFile(refused), Ui.TypeInto("|"), Ui.Answer(DialogResult.OK))
+        Assert.Contains("سیمی کلون ;", windows(2))
+        Assert.False(File.Exists(refused))
     End Sub
 
     <Fact>
@@ -92,5 +109,166 @@ Public Class MainWindowTests
         Assert.Equal("92,000,000", totalShown)
         Assert.Equal("رضا", Main.Cell(0, "DSW_FNAME"))
         Assert.Equal("31000000", Main.Cell(0, "DSW_MAZ"))
+    End Sub
+    <Fact>
+    Public Sub EditDialogColoursLengthsDatesAndNationalCodeAndKeepsRunningTotals()
+        Main.Open(Main.CopyOf("TORROLOR01.DBF"))
+        Dim colours As New List(Of Color)
+        Dim total As String = ""
+        Ui.Run(Sub() Editor.btn_edit.PerformClick(),
+               Sub(dialog)
+                   Dim edit = CType(dialog, FrmDbfRowEdit)
+                   edit.Chk_NamyeshField.Checked = True
+                   colours.AddRange({edit.lbl_DSW_FNAME.ForeColor, edit.lbl_DSW_IDATE.ForeColor, edit.Lbl_PER_NATCOD.ForeColor})
+                   edit.Chk_NamyeshField.Checked = False
+                   edit.txt_DSW_FNAME.Text = "علیرضا"
+                   edit.txt_DSW_IDATE.Text = "02/07/31"
+                   edit.TXT_PER_NATCOD.Text = "0012345670"
+                   edit.Chk_NamyeshField.Checked = True
+                   colours.AddRange({edit.lbl_DSW_FNAME.ForeColor, edit.lbl_DSW_IDATE.ForeColor, edit.Lbl_PER_NATCOD.ForeColor})
+                   edit.txt_DSW_MAZ.Focus()
+                   edit.txt_DSW_MAZ.Text = "31000000"
+                   edit.txt_DSW_MAH.Focus()
+                   total = edit.SUM_DSW_MAZ.Text
+                   edit.DialogResult = DialogResult.Cancel
+               End Sub)
+        Assert.Equal({Color.GreenYellow, Color.GreenYellow, Color.GreenYellow, Color.Yellow, Color.Red, Color.Red}, colours)
+        Assert.Equal("93,000,000", total)
+        Assert.Equal("علي", Main.Cell(0, "DSW_FNAME"))
+    End Sub
+
+    <Fact>
+    Public Sub FilterMatchesTheStartOrTheMiddleOfATextFieldAndTheValueOfANumber()
+        Main.Open(Main.CopyOf("TORROLOR01.DBF"))
+        Dim shown = Function() Editor.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("DSW_FNAME").Value.ToString).ToList()
+        Ui.Run(Sub()
+                   Editor.MyCombobox2.SelectedItem = "DSW_FNAME"
+                   Editor.txt_Search.Text = "علی"
+               End Sub)
+        Assert.Equal({"علي"}, shown())
+        Ui.Run(Sub() Editor.txt_Search.Text = "مد")
+        Assert.Empty(shown())
+        Ui.Run(Sub() Editor.Chk_BainReshteh.Checked = True)
+        Assert.Equal({"محمد"}, shown())
+        Assert.Equal("جستجوازوسط فیلد", Editor.Chk_BainReshteh.Text)
+        Ui.Run(Sub()
+                   Editor.Chk_BainReshteh.Checked = False
+                   Editor.MyCombobox2.SelectedItem = "DSW_DD"
+                   Editor.txt_Search.Text = "31"
+               End Sub)
+        Assert.Equal({"محمد"}, shown())
+        ' An empty search on a number field clears the filter.
+        Ui.Run(Sub() Editor.txt_Search.Text = "")
+        Assert.Equal(2, shown().Count)
+    End Sub
+
+    <Fact>
+    Public Sub InsertCopiesTheCurrentRowToTheEnd()
+        Main.Open(Main.CopyOf("TORROLOR01.DBF"))
+        Dim windows = Ui.Run(Sub() Editor.btn_ins.PerformClick(), Ui.Answer(DialogResult.OK))
+        Assert.Contains("« 3 »", windows(0))
+        Assert.Equal("/3", Editor.lbl_tedad.Text)
+        Assert.Equal("علي", Main.Cell(2, "DSW_FNAME"))
+        Assert.Equal("3", Main.Cell(2, "Radif_RecordNumber"))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesTheCurrentRowOnlyWhenConfirmed()
+        Main.Open(Main.CopyOf("TORROLOR01.DBF"))
+        Ui.Run(Sub() Editor.btn_delete.PerformClick(), Ui.Answer(DialogResult.No))
+        Assert.Equal("/2", Editor.lbl_tedad.Text)
+        Ui.Run(Sub() Editor.btn_delete.PerformClick(), Ui.Answer(DialogResult.Yes))
+        Assert.Equal("/1", Editor.lbl_tedad.Text)
+        Assert.Equal("محمد", Main.Cell(0, "DSW_FNAME"))
+    End Sub
+
+    <Fact>
+    Public Sub TotalsWindowShowsTheGroupedSums()
+        Main.Open(Main.CopyOf("TORROLOR01.DBF"))
+        Dim sums As New List(Of String)
+        Ui.Run(Sub() Editor.Btn_mohasebh.PerformClick(),
+               Sub(dialog)
+                   Dim totals = CType(dialog, FormVewSumDSW)
+                   sums.AddRange({totals.SUM_DSW_DD.Text, totals.SUM_DSW_MAZ.Text, totals.SUM_DSW_BIME.Text})
+                   totals.btn_exit.PerformClick()
+               End Sub)
+        Assert.Equal({"61", "92,000,000", "7,280,000"}, sums)
+    End Sub
+
+    <Fact>
+    Public Sub PrintViewShowsTheListAndItsPreviewPrintsEveryRow()
+        Main.Open(Main.CopyOf("TORROLOR01.DBF"))
+        Dim gridRows As Integer
+        Dim printedLines As Integer
+        Ui.Run(Sub() Editor.BtnCHap.PerformClick(),
+               Sub(dialog)
+                   Dim view = CType(dialog, FormVewCHAPDSW)
+                   gridRows = view.DataGridView1.RowCount
+                   view.btn_print.PerformClick()
+                   view.btn_exit.PerformClick()
+               End Sub,
+               Sub(preview)
+                   Dim document = CType(preview, PrintPreviewDialog).Document
+                   Dim controller As New Drawing.Printing.PreviewPrintController
+                   document.PrintController = controller
+                   document.Print()
+                   printedLines = TextLines(New Bitmap(controller.GetPreviewPageInfo()(0).Image))
+                   preview.Close()
+               End Sub)
+        Assert.Equal(2, gridRows)
+        Assert.Equal(3, printedLines)
+    End Sub
+
+    ''' <summary>
+    ''' Lines of text on a page: bands of pixel rows holding dark pixels, apart by at least five blank
+    ''' rows (an underscore or the dots under a letter stand closer to their line).
+    ''' </summary>
+    Private Shared Function TextLines(ByVal page As Bitmap) As Integer
+        Dim lines As Integer = 0
+        Dim blank As Integer = 5
+        For y As Integer = 0 To page.Height - 1
+            Dim dark As Boolean = False
+            For x As Integer = 0 To page.Width - 1 Step 2
+                If page.GetPixel(x, y).A > 128 AndAlso page.GetPixel(x, y).GetBrightness() < 0.5 Then dark = True : Exit For
+            Next
+            If dark AndAlso blank >= 5 Then lines += 1
+            blank = If(dark, 0, blank + 1)
+        Next
+        Return lines
+    End Function
+
+    <Fact>
+    Public Sub HeaderButtonListsTheDbaseHeaderValues()
+        Main.Open(Main.CopyOf("TORROLOR01.DBF"))
+        Dim windows = Ui.Run(Sub() Editor.btn_filename.PerformClick(), Ui.Answer(DialogResult.OK))
+        Assert.Contains("numRecords = - 2", windows(0))
+        Assert.Contains("headerLen - 897", windows(0))
+    End Sub
+
+    <Fact>
+    Public Sub AboutWindowOpensTheSupportWindowAndCloses()
+        Dim support As String = ""
+        Ui.Run(Sub() Editor.BtnAboutMe.PerformClick(),
+               Sub(about)
+                   CType(about, FormAboutMe).CButton3.PerformClick()
+                   CType(about, FormAboutMe).CButton1.PerformClick()
+               End Sub,
+               Sub(hemayat)
+                   support = CType(hemayat, FrmViewHemayat).txt_Hemayat.Text
+                   CType(hemayat, FrmViewHemayat).btn_exit.PerformClick()
+               End Sub)
+        Assert.Contains("0000-0000-0000-0000", support)
+    End Sub
+
+    <Fact>
+    Public Sub TextConversionButtonOpensTheConversionWindow()
+        Dim title As String = ""
+        ' The designer hides the button; its click is raised as a click on it would.
+        Ui.Run(Sub() GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Editor.btnExcel, {EventArgs.Empty}),
+               Sub(window)
+                   title = window.Text
+                   window.Close()
+               End Sub)
+        Assert.Equal("تبدیل فایل بیمه", title)
     End Sub
 End Class
