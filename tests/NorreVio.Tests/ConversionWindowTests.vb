@@ -4,8 +4,10 @@ Public Class ConversionWindowTests
     Implements IDisposable
 
     Private Converter As FrmReadDBF
+    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "NorreVio-" & Guid.NewGuid().ToString("N"))
 
     Public Sub New()
+        Directory.CreateDirectory(Folder)
         Ui.Run(Sub()
                    Converter = New FrmReadDBF
                    Converter.Show()
@@ -14,6 +16,7 @@ Public Class ConversionWindowTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Ui.Run(Sub() Converter.Close())
+        Directory.Delete(Folder, True)
     End Sub
 
     Private Function Ticked() As List(Of String)
@@ -48,5 +51,100 @@ Public Class ConversionWindowTests
         Assert.Equal(2, Converter.DataGridView1.RowCount)
         Assert.Equal(1234567890123.0, Converter.DataGridView1.Rows(0).Cells("ACCOUNT").Value)
         Assert.Equal(14020511.0, Converter.DataGridView1.Rows(1).Cells("LDATE").Value)
+    End Sub
+
+    Private Function Load(ByVal name As String) As String
+        Dim copy As String = Path.Combine(Folder, name)
+        File.Copy(name, copy, True)
+        Ui.Run(Sub() Converter.btn_run_Update.PerformClick(), Ui.ChooseFile(copy))
+        Return copy
+    End Function
+
+    Private Function Cell(ByVal row As Integer, ByVal column As String) As String
+        Return Converter.DataGridView1.Rows(row).Cells(column).Value.ToString
+    End Function
+
+    <Fact>
+    Public Sub ReadingADbaseFileListsItsFieldsTicksTheTextOnesAndConvertsThemBothWays()
+        Load("TORROLOR01.DBF")
+        Assert.Equal(27, Converter.CustomGrid1.RowCount)
+        Assert.Equal(27, Converter.MyCombobox3.Items.Count)
+        Assert.Equal(2, Converter.DataGridView1.RowCount)
+        Assert.Equal(17, Ticked().Count)
+        Assert.True(Converter.Button2.Enabled)
+        Dim dos As String = Cell(0, "DSW_FNAME")
+        Ui.Run(Sub() Converter.Button1.PerformClick())
+        Assert.Equal("علي", Cell(0, "DSW_FNAME"))
+        Assert.Equal("تهران", Cell(0, "DSW_IDPLC"))
+        Ui.Run(Sub() Converter.Button3.PerformClick())
+        Assert.Equal(dos, Cell(0, "DSW_FNAME"))
+    End Sub
+
+    <Fact>
+    Public Sub WritingADbaseFileToTheTypedPathKeepsFieldsAndRows()
+        Load("DSKKAR01.DBF")
+        Dim target As String = Path.Combine(Folder, "written.dbf")
+        Ui.Run(Sub() Converter.txtCSVFilePath.Text = target)
+        Dim windows = Ui.Run(Sub() Converter.Button2.PerformClick(), Ui.Answer(DialogResult.OK))
+        Assert.Contains("با تعداد 1 رکورد", windows(0))
+        Dim written As DataTable = Nothing
+        Ui.Run(Sub() written = New FrmDBFStructure().ReadDBF(target))
+        Assert.Equal(23, written.Columns.Count)
+        Assert.Equal(Cell(0, "DSK_NAME"), written.Rows(0)("DSK_NAME"))
+        Assert.Equal(104000000.0, written.Rows(0)("DSK_TTOTL"))
+    End Sub
+
+    <Fact>
+    Public Sub TextFilesHoldTheTickedOrAllShownFieldsQuoted()
+        Load("TORROLOR01.DBF")
+        Ui.Run(Sub()
+                   Converter.MyCheckBox1.Checked = True
+                   Converter.MyCheckBox1.Checked = False
+                   Converter.CustomGrid1.Rows(0).Cells(0).Value = True
+                   Converter.CustomGrid1.Rows(17).Cells(0).Value = True
+               End Sub)
+        Dim ticked As String = Path.Combine(Folder, "ticked.txt")
+        Ui.Run(Sub() Converter.Button6.PerformClick(), Ui.ChooseFile(ticked))
+        Assert.Equal({"""1234567890"",""30""", """1234567890"",""31"""}, File.ReadAllLines(ticked))
+
+        Dim all As String = Path.Combine(Folder, "all.txt")
+        Ui.Run(Sub() Converter.Button12.PerformClick(), Ui.ChooseFile(all))
+        Dim lines = File.ReadAllLines(all)
+        Assert.Equal(3, lines.Length)
+        Assert.Equal("", lines(0))
+        Assert.Equal(27, lines(1).Split(","c).Length)
+        Assert.StartsWith("""1234567890"",""3"",""5"",""01 ", lines(1))
+    End Sub
+
+    <Fact>
+    Public Sub TickedFieldsAndTargetNamesAreSavedAndRestored()
+        Load("TORROLOR01.DBF")
+        Dim saved As List(Of String) = Ticked()
+        Assert.Contains(".stc", Ui.Run(Sub() Converter.Button8.PerformClick(), Ui.Answer(DialogResult.OK))(0))
+        Ui.Run(Sub() Converter.MyCheckBox1.Checked = True)
+        Assert.Equal(27, Ticked().Count)
+        Ui.Run(Sub() Converter.Button9.PerformClick())
+        Assert.Equal(saved, Ticked())
+
+        Dim firstName As DataGridViewRow = Converter.CustomGrid1.Rows(5)
+        Ui.Run(Sub() firstName.Cells(6).Value = "FIRST")
+        Assert.Contains(".SET", Ui.Run(Sub() Converter.Button10.PerformClick(), Ui.Answer(DialogResult.OK))(0))
+        Ui.Run(Sub() firstName.Cells(6).Value = "")
+        Ui.Run(Sub() Converter.Button11.PerformClick())
+        Assert.Equal("FIRST", firstName.Cells(6).Value)
+        Assert.Equal("DSW_LNAME", Converter.CustomGrid1.Rows(6).Cells(6).Value)
+    End Sub
+
+    <Fact>
+    Public Sub TickAllAndTheLayoutOptions()
+        Load("TORROLOR01.DBF")
+        Ui.Run(Sub() Converter.MyCheckBox1.Checked = True)
+        Assert.Equal(27, Ticked().Count)
+        Ui.Run(Sub() Converter.MyCheckBox1.Checked = False)
+        Assert.Empty(Ticked())
+        Ui.Run(Sub() Converter.RB_BMI.Checked = True)
+        Assert.Equal("c:\bimeh\BMIPYROL.DBF", Converter.txtCSVFilePath.Text)
+        Assert.Equal(0, Converter.DataGridView1.RowCount)
+        Assert.Equal(0, Converter.CustomGrid1.RowCount)
     End Sub
 End Class

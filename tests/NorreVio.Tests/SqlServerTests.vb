@@ -11,15 +11,15 @@ Public Class StandInServer
 
     Public ReadOnly Main As MainWindow
     Private ReadOnly Server As Process
+    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "NorreVio-sql-" & Guid.NewGuid().ToString("N"))
 
     Public Sub New()
         Dim probe As New TcpListener(IPAddress.Loopback, 0)
         probe.Start()
         Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
         probe.Stop()
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "NorreVio-sql-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
-        Server = Process.Start(New ProcessStartInfo("mono", "SqlServerStandIn.exe " & port.ToString & " " & Path.Combine(folder, "standin.db")) With {.UseShellExecute = False})
+        Directory.CreateDirectory(Folder)
+        Server = Process.Start(New ProcessStartInfo("mono", "SqlServerStandIn.exe " & port.ToString & " " & Path.Combine(Folder, "standin.db")) With {.UseShellExecute = False})
         For attempt As Integer = 1 To 100
             Try
                 Using client As New TcpClient("127.0.0.1", port)
@@ -29,7 +29,7 @@ Public Class StandInServer
                 Threading.Thread.Sleep(100)
             End Try
         Next
-        Converter.ConfigPathname = Path.Combine(folder, "NorreVio.exe.Con")
+        Converter.ConfigPathname = Path.Combine(Folder, "NorreVio.exe.Con")
         File.WriteAllText(Converter.ConfigPathname, "Data Source=127.0.0.1," & port.ToString & ";Initial Catalog=standin;User ID=sa;Password=standin" & vbCrLf)
         Main = New MainWindow
     End Sub
@@ -37,6 +37,8 @@ Public Class StandInServer
     Public Sub Dispose() Implements IDisposable.Dispose
         Main.Dispose()
         Server.Kill()
+        Server.WaitForExit()
+        Directory.Delete(Folder, True)
     End Sub
 End Class
 

@@ -22,7 +22,8 @@ Public Class StartTests
             Assert.Empty(windows)
             Assert.Equal("ا", NorreVio.Converter.FoxDicStr(199))
         Finally
-            Ui.Run(Sub() main.Close())
+            Ui.Run(Sub() editor.btn_exit.PerformClick())
         End Try
+        Assert.True(main.IsDisposed)
     End Sub
 End Class
