@@ -45,7 +45,14 @@ Public NotInheritable Class Ui
                                                   If nextAnswer < answers.Length Then
                                                       Dim answer As Action(Of Form) = answers(nextAnswer)
                                                       nextAnswer += 1
-                                                      dialog.BeginInvoke(New Action(Sub() answer(dialog)))
+                                                      dialog.BeginInvoke(New Action(Sub()
+                                                                                        Try
+                                                                                            answer(dialog)
+                                                                                        Catch ex As Exception
+                                                                                            failure = ex
+                                                                                            dialog.DialogResult = DialogResult.Cancel
+                                                                                        End Try
+                                                                                    End Sub))
                                                   Else
                                                       failure = New Exception("Unanswered window: " & TextOf(dialog))
                                                       dialog.DialogResult = DialogResult.Cancel
