@@ -6,10 +6,7 @@ Public Class MyCheckBox
     Public Property EnterToTab As Boolean
 
     Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
-        If EnterToTab AndAlso e.KeyCode = Keys.Enter Then
-            e.SuppressKeyPress = True
-            Parent.SelectNextControl(Me, True, True, True, True)
-        End If
+        MoveOnEnter(Me, EnterToTab, e)
         MyBase.OnKeyDown(e)
     End Sub
 End Class

@@ -65,10 +65,7 @@ Public Class MyToolTipFormatText
     End Sub
 
     Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
-        If EnterToTab AndAlso e.KeyCode = Keys.Enter Then
-            e.SuppressKeyPress = True
-            Parent.SelectNextControl(Me, True, True, True, True)
-        End If
+        MoveOnEnter(Me, EnterToTab, e)
         MyBase.OnKeyDown(e)
     End Sub
 End Class
