@@ -1,12 +1,16 @@
 Imports NorreVio
 
+''' <summary>
+''' The conversion window, opened after the program has started (the start reads the DOS letter
+''' table that the DOS conversion uses).
+''' </summary>
 Public Class ConversionWindowTests
-    Implements IDisposable
+    Implements IDisposable, IClassFixture(Of MainWindow)
 
     Private Converter As FrmReadDBF
     Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "NorreVio-" & Guid.NewGuid().ToString("N"))
 
-    Public Sub New()
+    Public Sub New(ByVal main As MainWindow)
         Directory.CreateDirectory(Folder)
         Ui.Run(Sub()
                    Converter = New FrmReadDBF
