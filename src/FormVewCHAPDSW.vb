@@ -40,13 +40,14 @@ Public Class FormVewCHAPDSW
         Dim lineHeight As Single = Font.GetHeight(e.Graphics) + 4
         Dim columnWidth As Single = CSng(e.MarginBounds.Width / DT.Columns.Count)
         Dim y As Single = e.MarginBounds.Top
+        Dim cell = Function(c As Integer) New RectangleF(e.MarginBounds.Right - (c + 1) * columnWidth, y, columnWidth, lineHeight)
         For c As Integer = 0 To DT.Columns.Count - 1
-            e.Graphics.DrawString(DT.Columns(c).ColumnName, Font, Brushes.Black, New RectangleF(e.MarginBounds.Right - (c + 1) * columnWidth, y, columnWidth, lineHeight), format)
+            e.Graphics.DrawString(DT.Columns(c).ColumnName, Font, Brushes.Black, cell(c), format)
         Next
         y += lineHeight
         While PrintRow < DT.Rows.Count AndAlso y + lineHeight <= e.MarginBounds.Bottom
             For c As Integer = 0 To DT.Columns.Count - 1
-                e.Graphics.DrawString(DT.Rows(PrintRow)(c).ToString, Font, Brushes.Black, New RectangleF(e.MarginBounds.Right - (c + 1) * columnWidth, y, columnWidth, lineHeight), format)
+                e.Graphics.DrawString(DT.Rows(PrintRow)(c).ToString, Font, Brushes.Black, cell(c), format)
             Next
             y += lineHeight
             PrintRow += 1
