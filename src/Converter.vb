@@ -1025,13 +1025,13 @@ Module Converter
                 reverse_code = i
         End Select
         If _ok Then
-            Return ChrW(reverse_code)
+            Return Chr(reverse_code)
         End If
         ' Codes 32 and 143 are returned directly. All other codes go through the FoxDicCod and
         ' FoxDicStr tables.
         If reverse_code = 32 Or reverse_code = 143 Then
             If reverse_code = 143 Then
-                Return ChrW(143)
+                Return Chr(143)
             End If
             Return Chr(reverse_code)
         End If

@@ -37,17 +37,28 @@ Public Class FormVewCHAPDSW
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim format As New StringFormat(StringFormatFlags.DirectionRightToLeft Or StringFormatFlags.NoWrap)
-        Dim lineHeight As Single = Font.GetHeight(e.Graphics) + 4
-        Dim columnWidth As Single = CSng(e.MarginBounds.Width / DT.Columns.Count)
-        Dim y As Single = e.MarginBounds.Top
-        Dim cell = Function(c As Integer) New RectangleF(e.MarginBounds.Right - (c + 1) * columnWidth, y, columnWidth, lineHeight)
+        ' Column c runs from edge(c) to edge(c + 1), from the right, as wide as its widest heading or
+        ' value plus a gap; a list wider than the margins is printed in a smaller font that fits.
+        Dim edge(DT.Columns.Count) As Single
         For c As Integer = 0 To DT.Columns.Count - 1
-            e.Graphics.DrawString(DT.Columns(c).ColumnName, Font, Brushes.Black, cell(c), format)
+            Dim width As Single = e.Graphics.MeasureString(DT.Columns(c).ColumnName, Font).Width
+            For Each row As DataRow In DT.Rows
+                width = Math.Max(width, e.Graphics.MeasureString(row(c).ToString, Font).Width)
+            Next
+            edge(c + 1) = edge(c) + width + 8
+        Next
+        Dim scale As Single = Math.Min(1, e.MarginBounds.Width / edge(DT.Columns.Count))
+        Dim printFont As New Font(Font.FontFamily, Font.Size * scale)
+        Dim lineHeight As Single = printFont.GetHeight(e.Graphics) + 4
+        Dim y As Single = e.MarginBounds.Top
+        Dim cell = Function(c As Integer) New RectangleF(e.MarginBounds.Right - edge(c + 1) * scale, y, (edge(c + 1) - edge(c)) * scale, lineHeight)
+        For c As Integer = 0 To DT.Columns.Count - 1
+            e.Graphics.DrawString(DT.Columns(c).ColumnName, printFont, Brushes.Black, cell(c), format)
         Next
         y += lineHeight
         While PrintRow < DT.Rows.Count AndAlso y + lineHeight <= e.MarginBounds.Bottom
             For c As Integer = 0 To DT.Columns.Count - 1
-                e.Graphics.DrawString(DT.Rows(PrintRow)(c).ToString, Font, Brushes.Black, cell(c), format)
+                e.Graphics.DrawString(DT.Rows(PrintRow)(c).ToString, printFont, Brushes.Black, cell(c), format)
             Next
             y += lineHeight
             PrintRow += 1

@@ -491,11 +491,11 @@ Private Structure FieldDescriptor
                                 End If
                             Catch
                             End Try
-                        ' Only an uppercase "Y" counts as true; any other byte, including "T", "t"
-                        ' and "?", is stored as False.
+                        ' "T", "t", "Y" and "y" count as true; any other byte, such as "N", "F" or
+                        ' "?", is stored as False.
                         Case "L"c
                             'Boolean
-                            If ("Y"c = drd.ReadChar()) Then
+                            If "TtYy".Contains(drd.ReadChar()) Then
                                 row(currentField) = True
                             Else
                                 row(currentField) = False

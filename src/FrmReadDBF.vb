@@ -52,6 +52,8 @@ Public Class FrmReadDBF
     End Sub
 
     Private Sub btn_run_Update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_run_Update.Click
+        If DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
+        If CustomGrid1.RowCount > 0 Then CustomGrid1.CurrentCell = CustomGrid1(0, 0)
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
@@ -274,7 +276,7 @@ Public Class FrmReadDBF
     Private Sub CreateDBF(ByRef N_f As String)
         Dim dtNow As DateTime = Now
 
-        Dim strwriter As System.IO.BinaryWriter = New System.IO.BinaryWriter(System.IO.File.OpenWrite(N_f), System.Text.Encoding.UTF8)
+        Dim strwriter As System.IO.BinaryWriter = New System.IO.BinaryWriter(System.IO.File.Create(N_f), System.Text.Encoding.UTF8)
         Dim i As Integer
         Dim s_record As Integer
 
@@ -352,7 +354,7 @@ Public Class FrmReadDBF
 
         Next
 
-        ' Each field descriptor carries the name padded with zero bytes to 10, then the type, the
+        ' Each field descriptor carries the name padded with zero bytes to 11, then the type, the
         ' address, the size, and zero bytes for the reserved part.
         For i = 0 To struName.Count - 1
 
@@ -366,7 +368,8 @@ Public Class FrmReadDBF
                 Next
             End If
 
-            strwriter.Write(struType(i).ToString)
+            strwriter.Write(CByte(0))
+            strwriter.Write(CByte(Asc(struType(i).ToString)))
 
             If Val(struAdrs(i)) > 256 Then
 
@@ -508,6 +511,8 @@ Public Class FrmReadDBF
     End Sub
     Public Sub CreatDBFfromTextFile()
         ds.Clear()
+        If DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
+        If CustomGrid1.RowCount > 0 Then CustomGrid1.CurrentCell = CustomGrid1(0, 0)
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
@@ -575,9 +580,9 @@ Public Class FrmReadDBF
                 Row = Row.Replace(";", ",").Replace(Chr(34), "")
                 rs = Row.Split(",")
 
-                ' Lines with 20 or fewer fields are skipped without notice; accepted lines are
+                ' Lines with fewer than 27 fields are skipped without notice; accepted lines are
                 ' read up to rs(26), the 27th field.
-                If rs.Length > 20 Then
+                If rs.Length >= 27 Then
 
                     dr = DS_DBFDSKAR1.Tables("TORROLOR").NewRow
                     dr("DSW_ID") = rs(rt + 1)
@@ -628,9 +633,9 @@ Public Class FrmReadDBF
                 Row = sr.ReadLine
                 Row = Row.Replace(";", ",").Replace(Chr(34), "")
                 rs = Row.Split(",")
-                ' Lines with fewer than 22 fields are skipped; accepted lines are read up to
+                ' Lines with fewer than 23 fields are skipped; accepted lines are read up to
                 ' rs(22).
-                If rs.Length >= 22 Then
+                If rs.Length >= 23 Then
 
 
                     dr = DS_DBFDSKAR1.Tables("DSKKAR").NewRow
@@ -1049,6 +1054,8 @@ Public Class FrmReadDBF
     ''' options clears the grids twice.
     ''' </summary>
     Private Sub RB_torrolor_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_torrolor.CheckedChanged
+        If DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
+        If CustomGrid1.RowCount > 0 Then CustomGrid1.CurrentCell = CustomGrid1(0, 0)
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
@@ -1057,6 +1064,8 @@ Public Class FrmReadDBF
     End Sub
 
     Private Sub RB_Dskar_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_Dskar.CheckedChanged
+        If DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
+        If CustomGrid1.RowCount > 0 Then CustomGrid1.CurrentCell = CustomGrid1(0, 0)
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
@@ -1130,6 +1139,8 @@ Public Class FrmReadDBF
     End Sub
     Private Sub LoadingTextFile()
 
+        If DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
+        If CustomGrid1.RowCount > 0 Then CustomGrid1.CurrentCell = CustomGrid1(0, 0)
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
@@ -1199,6 +1210,8 @@ Public Class FrmReadDBF
         Try
             ReadTable(TBFileName, "")
         Catch ex As Exception
+            ' ReadTable leaves its connection open when the read fails; close it for the next read.
+            SqlCnn.Close()
             fMsgBox.Show(ex.Message)
         End Try
 
@@ -1359,7 +1372,7 @@ Public Class FrmReadDBF
 
         Next
 
-        naamcolumn = naamcolumn & ") VALUES "
+        naamcolumn = naamcolumn.TrimEnd(","c) & ") VALUES "
         Dim i As Integer = 0
         If ArrListColumn.Count <= 0 Then Exit Sub
         For Each tableRow As DataRow In dt.Rows
@@ -1446,9 +1459,9 @@ Public Class FrmReadDBF
             For Each dtSelect As DataGridViewRow In CustomGrid1.Rows
 
                 dtSelect.Cells(0).Value = False
-                ' Saved names are upper-cased and trimmed, while the grid value is compared as it
-                ' stands. Only names stored upper-case and unpadded are ticked again.
-                If colchek.IndexOf(dtSelect.Cells(1).Value) <> -1 Then dtSelect.Cells(0).Value = True
+                ' Saved names are upper-cased and trimmed, and so is the grid's name they are
+                ' compared with.
+                If colchek.IndexOf(dtSelect.Cells(1).Value.ToString.ToUpper.Trim) <> -1 Then dtSelect.Cells(0).Value = True
 
             Next
         End If
@@ -1506,7 +1519,7 @@ Public Class FrmReadDBF
 
             For Each dtSelect As DataGridViewRow In CustomGrid1.Rows
                 If colread.IndexOf(dtSelect.Cells(1).Value.ToString.ToUpper.Trim) <> -1 Then
-                    dtSelect.Cells(6).Value = colwrite.Item(colread.IndexOf(dtSelect.Cells(1).Value))
+                    dtSelect.Cells(6).Value = colwrite.Item(colread.IndexOf(dtSelect.Cells(1).Value.ToString.ToUpper.Trim))
 
                 End If
             Next
@@ -1518,6 +1531,8 @@ Public Class FrmReadDBF
     End Sub
 
     Private Sub RB_BMI_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_BMI.CheckedChanged
+        If DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
+        If CustomGrid1.RowCount > 0 Then CustomGrid1.CurrentCell = CustomGrid1(0, 0)
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""

@@ -31,10 +31,10 @@ Partial Public Class frmDBFedit
                       "    کاما," & vbNewLine & _
                       "     سیمی کلون ;", "کارکتر جداکننده فیلدها", sepCHAR)
             ' Any separator other than comma or semicolon shows the allowed choices and ends the
-            ' export without writing anything.
-            If sepCHAR <> "," And sepCHAR <> ";" Then sepCHAR = CStr(fMsgBox.Show("کارکتر جداکننده فیلدها" & vbNewLine & _
+            ' export without writing anything; sepCHAR goes back to ";" for the DOS save.
+            If sepCHAR <> "," And sepCHAR <> ";" Then sepCHAR = ";" : fMsgBox.Show("کارکتر جداکننده فیلدها" & vbNewLine & _
                       "    کاما," & vbNewLine & _
-                      "     سیمی کلون ;")) : Exit Sub
+                      "     سیمی کلون ;") : Exit Sub
             ' False overwrites any existing file. Encoding.UTF8 writes a byte order mark, which
             ' keeps the Persian text readable when the file is opened elsewhere.
             Dim f As New System.IO.StreamWriter(SaveFileDialog1.FileName, False, System.Text.Encoding.UTF8)
@@ -251,7 +251,7 @@ Partial Public Class frmDBFedit
             rows("DSW_FNAME") = cells.Cells(5).Value
             rows("DSW_LNAME") = cells.Cells(6).Value
             rows("DSW_DNAME") = cells.Cells(7).Value
-            rows("DSW_MAZ") = cells.Cells(20).Value
+            rows("DSW_MAZ") = cells.Cells(19).Value
             rows("DSW_BIME") = cells.Cells(23).Value
             DS_DBFDSKAR1.Tables("DSKWORCHAP").Rows.Add(rows)
         Next

@@ -49,8 +49,10 @@ Public Class MyToolTipFormatText
         Dim number As Double
         If _formatting OrElse plain = "" Then Exit Sub
         If Not Double.TryParse(plain, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, number) Then Exit Sub
+        Dim fromEnd As Integer = TextLength - SelectionStart
         _formatting = True
         Text = number.ToString("#,##0.##########", Globalization.CultureInfo.InvariantCulture)
+        SelectionStart = Math.Max(0, TextLength - fromEnd)
         _formatting = False
     End Sub
 

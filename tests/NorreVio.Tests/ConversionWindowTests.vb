@@ -121,8 +121,35 @@ Public Class ConversionWindowTests
     End Sub
 
     <Fact>
-    Public Sub TickedFieldsAndTargetNamesAreSavedAndRestored()
+    Public Sub ReadingAgainOrChangingTheLayoutAfterScrollingBothGridsRightRepaints()
+        Dim scrollRight = Sub()
+                              For Each grid As DataGridView In {Converter.DataGridView1, Converter.CustomGrid1}
+                                  grid.CurrentCell = grid(grid.ColumnCount - 1, grid.RowCount - 1)
+                              Next
+                          End Sub
         Load("TORROLOR01.DBF")
+        Ui.Run(scrollRight)
+        Load("DSKKAR01.DBF")
+        Assert.Equal(23, Converter.CustomGrid1.RowCount)
+        Ui.Run(Sub()
+                   scrollRight()
+                   Converter.RB_BMI.Checked = True
+                   Converter.Refresh()
+               End Sub)
+        Assert.Equal(0, Converter.DataGridView1.ColumnCount)
+    End Sub
+
+    <Fact>
+    Public Sub TickedFieldsAndTargetNamesAreSavedAndRestored()
+        ' Field names in lower case are matched with the upper-cased names the files hold.
+        Dim lower As String = Path.Combine(Folder, "lower.dbf")
+        Dim bytes As Byte() = File.ReadAllBytes("TORROLOR01.DBF")
+        For b As Integer = 32 To 32 * 28 - 1
+            If b Mod 32 < 11 AndAlso bytes(b) >= 65 AndAlso bytes(b) <= 90 Then bytes(b) += CByte(32)
+        Next
+        File.WriteAllBytes(lower, bytes)
+        Ui.Run(Sub() Converter.btn_run_Update.PerformClick(), Ui.ChooseFile(lower))
+        Assert.Equal("dsw_fname", Converter.CustomGrid1.Rows(5).Cells(1).Value)
         Dim saved As List(Of String) = Ticked()
         Assert.Contains(".stc", Ui.Run(Sub() Converter.Button8.PerformClick(), Ui.Answer(DialogResult.OK))(0))
         Ui.Run(Sub() Converter.MyCheckBox1.Checked = True)

@@ -23,6 +23,8 @@ Public Class MainWindowTests
         Assert.Equal("00000002", Main.Cell(1, "DSW_ID1"))
         Assert.True(Editor.btn_edit.Enabled)
 
+        ' Scrolled to the last column, the grid is brought back before it is unbound and repaints.
+        Ui.Run(Sub() Editor.DataGridView1.CurrentCell = Editor.DataGridView1(26, 0))
         Main.Open(Main.CopyOf("DSKKAR01.DBF"))
         Assert.Equal("/1", Editor.lbl_tedad.Text)
         Assert.Equal("شركت نمونه", Main.Cell(0, "DSK_NAME"))
@@ -48,8 +50,9 @@ Public Class MainWindowTests
             Dim shown As String = Main.Cell(0, pair(3))
             Dim count As String = Editor.DataGridView1.RowCount.ToString
             Dim saved As String = Path.Combine(Main.Folder, pair(1))
-            Dim windows = Ui.Run(Sub() Editor.BtnSaveDOSDBFFile.PerformClick(), Ui.ChooseFile(saved), Ui.Answer(DialogResult.OK))
-            Assert.Contains("با تعداد " & count & " رکورد", windows(1))
+            File.WriteAllBytes(saved, New Byte(99999) {})
+            Dim windows = Ui.Run(Sub() Editor.BtnSaveDOSDBFFile.PerformClick(), Ui.ChooseFile(saved), Ui.Answer(DialogResult.Yes), Ui.Answer(DialogResult.OK))
+            Assert.Contains("با تعداد " & count & " رکورد", windows(2))
 
             Dim layout, written As FrmDBFStructure
             Ui.Run(Sub()
@@ -64,6 +67,10 @@ Public Class MainWindowTests
             Assert.Equal(header(layout, "recordLen"), header(written, "recordLen"))
             Dim fields = Function(f As FrmDBFStructure) f.DS_DBFStructure1.DBF_Structure.Cast(Of DataRow)().Select(Function(r) r("Name").ToString & " " & r("Type").ToString & r("Size").ToString).ToList()
             Assert.Equal(fields(layout), fields(written))
+            ' The old, longer file is replaced, and byte 10 of each field name is zero.
+            Dim bytes As Byte() = File.ReadAllBytes(saved)
+            Assert.Equal(CInt(header(written, "headerLen")) + CInt(count) * CInt(header(written, "recordLen")), bytes.Length)
+            Assert.All(Enumerable.Range(1, fields(written).Count), Sub(f) Assert.Equal(0, bytes(f * 32 + 10)))
 
             Main.Open(saved)
             Assert.Equal(shown, Main.Cell(0, pair(3)))
@@ -88,6 +95,9 @@ Public Class MainWindowTests
         Dim windows = Ui.Run(Sub() Editor.BtnCSV.PerformClick(), Ui.ChooseFile(refused), Ui.TypeInto("|"), Ui.Answer(DialogResult.OK))
         Assert.Contains("سیمی کلون ;", windows(2))
         Assert.False(File.Exists(refused))
+        ' The refused separator leaves one the DOS save can use.
+        Dim saved As String = Path.Combine(Main.Folder, "TORROLOR03.DBF")
+        Assert.Contains("با تعداد 2 رکورد", Ui.Run(Sub() Editor.BtnSaveDOSDBFFile.PerformClick(), Ui.ChooseFile(saved), Ui.Answer(DialogResult.OK))(1))
     End Sub
 
     <Fact>
@@ -101,7 +111,10 @@ Public Class MainWindowTests
                    dateLabel = edit.lbl_DSW_IDATE.Text
                    totalShown = edit.SUM_DSW_MAZ.Text
                    edit.txt_DSW_FNAME.Text = "رضا"
-                   edit.txt_DSW_MAZ.Text = "31000000"
+                   edit.txt_DSW_MAZ.Text = ""
+                   For Each digit As Char In "31000000"
+                       edit.txt_DSW_MAZ.SelectedText = digit
+                   Next
                    edit.btn_save.PerformClick()
                End Sub)
         Assert.Equal("3/20", lengthLabel)
@@ -198,12 +211,13 @@ Public Class MainWindowTests
     <Fact>
     Public Sub PrintViewShowsTheListAndItsPreviewPrintsEveryRow()
         Main.Open(Main.CopyOf("TORROLOR01.DBF"))
-        Dim gridRows As Integer
-        Dim printedLines As Integer
+        Dim gridRows, printedLines, printedColumns As Integer
+        Dim printedMaz As Object = Nothing
         Ui.Run(Sub() Editor.BtnCHap.PerformClick(),
                Sub(dialog)
                    Dim view = CType(dialog, FormVewCHAPDSW)
                    gridRows = view.DataGridView1.RowCount
+                   printedMaz = view.DT.Rows(0)("DSW_MAZ")
                    view.btn_print.PerformClick()
                    view.btn_exit.PerformClick()
                End Sub,
@@ -212,11 +226,17 @@ Public Class MainWindowTests
                    Dim controller As New Drawing.Printing.PreviewPrintController
                    document.PrintController = controller
                    document.Print()
-                   printedLines = TextLines(New Bitmap(controller.GetPreviewPageInfo()(0).Image))
+                   Dim page As New Bitmap(controller.GetPreviewPageInfo()(0).Image)
+                   printedLines = TextLines(page)
+                   ' Turned a quarter, the lines are the columns: nine, each apart from the next.
+                   page.RotateFlip(RotateFlipType.Rotate90FlipNone)
+                   printedColumns = TextLines(page)
                    preview.Close()
                End Sub)
         Assert.Equal(2, gridRows)
         Assert.Equal(3, printedLines)
+        Assert.Equal(9, printedColumns)
+        Assert.Equal(CDbl(Main.Cell(0, "DSW_MAZ")), CDbl(printedMaz))
     End Sub
 
     ''' <summary>
@@ -228,7 +248,7 @@ Public Class MainWindowTests
         Dim blank As Integer = 5
         For y As Integer = 0 To page.Height - 1
             Dim dark As Boolean = False
-            For x As Integer = 0 To page.Width - 1 Step 2
+            For x As Integer = 0 To page.Width - 1
                 If page.GetPixel(x, y).A > 128 AndAlso page.GetPixel(x, y).GetBrightness() < 0.5 Then dark = True : Exit For
             Next
             If dark AndAlso blank >= 5 Then lines += 1

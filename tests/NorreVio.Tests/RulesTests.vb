@@ -33,6 +33,8 @@ Public Class RulesTests
         Assert.Equal("علي رضا", Converter.Dos2win(dos).Trim)
         Assert.Equal(Space(5), Converter.win2dos("  ", 5))
         Assert.Equal("2014", Converter.Dos2win(Chr(132) & Chr(129) & Chr(128) & Chr(130)))
+        ' Lam-alef and hamza keep their DOS codes (242, 143) in the ANSI code page.
+        Assert.Equal({242, 143}, Converter.win2dos("ءلا", 2).Select(Function(c) Asc(c)))
         Assert.Equal("cba", Converter.f_sis("abc"))
     End Sub
 

@@ -69,6 +69,8 @@ Public Class SqlServerTests
         Dim names = Converter.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("DSW_FNAME").Value.ToString).ToList()
         Assert.Contains("already exists", CreateTable("PersonalInfo", "DSW_ID", "CODE")(1))
 
+        ' A failed read leaves the connection closed, so the next read succeeds.
+        Ui.Run(Sub() Converter.BtnReadTable.PerformClick(), Ui.TypeInto("Missing"), Ui.Answer(DialogResult.OK))
         Ui.Run(Sub() Converter.BtnReadTable.PerformClick(), Ui.TypeInto("PersonalInfo"))
         Assert.Equal(2, Converter.DataGridView1.RowCount)
         Assert.Equal("1234567890", Converter.DataGridView1.Rows(0).Cells("CODE").Value)
@@ -79,5 +81,10 @@ Public Class SqlServerTests
         Ui.Run(Sub() Converter.BtnReadTable.PerformClick(), Ui.TypeInto("Workers"))
         Assert.Equal(4, Converter.DataGridView1.RowCount)
         Assert.Equal("1234567890", Converter.DataGridView1.Rows(3).Cells("HCODE").Value)
+
+        ' With the last field unticked, the column list still ends without a comma.
+        Ui.Run(Sub() Converter.btn_run_Update.PerformClick(), Ui.ChooseFile(Main.CopyOf("TORROLOR01.DBF")))
+        Converter.CustomGrid1.Rows(26).Cells(0).Value = False
+        Assert.Contains("تعداد   2  رکورد اضافه شد", Ui.Run(Sub() Converter.Button7.PerformClick(), Ui.TypeInto("Unticked"), Ui.Answer(DialogResult.OK))(1))
     End Sub
 End Class
