@@ -52,6 +52,8 @@ Public Class FrmReadDBF
     End Sub
 
     Private Sub btn_run_Update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_run_Update.Click
+        ' Both grids go back to their first column before they are unbound, here and wherever they
+        ' are unbound after a user may have scrolled them: Mono cannot paint them otherwise.
         If DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
         If CustomGrid1.RowCount > 0 Then CustomGrid1.CurrentCell = CustomGrid1(0, 0)
         DataGridView1.DataMember = ""
