@@ -51,11 +51,17 @@ Public Class FrmReadDBF
 
     End Sub
 
-    Private Sub btn_run_Update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_run_Update.Click
-        ' Both grids go back to their first column before they are unbound, here and wherever they
-        ' are unbound after a user may have scrolled them: Mono cannot paint them otherwise.
+    ''' <summary>
+    ''' Brings both grids back to their first column. Called before the grids are unbound wherever a
+    ''' user may have scrolled them: Mono cannot paint a grid that is unbound while scrolled right.
+    ''' </summary>
+    Private Sub ShowFirstColumns()
         If DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
         If CustomGrid1.RowCount > 0 Then CustomGrid1.CurrentCell = CustomGrid1(0, 0)
+    End Sub
+
+    Private Sub btn_run_Update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_run_Update.Click
+        ShowFirstColumns()
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
@@ -513,8 +519,7 @@ Public Class FrmReadDBF
     End Sub
     Public Sub CreatDBFfromTextFile()
         ds.Clear()
-        If DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
-        If CustomGrid1.RowCount > 0 Then CustomGrid1.CurrentCell = CustomGrid1(0, 0)
+        ShowFirstColumns()
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
@@ -1056,8 +1061,7 @@ Public Class FrmReadDBF
     ''' options clears the grids twice.
     ''' </summary>
     Private Sub RB_torrolor_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_torrolor.CheckedChanged
-        If DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
-        If CustomGrid1.RowCount > 0 Then CustomGrid1.CurrentCell = CustomGrid1(0, 0)
+        ShowFirstColumns()
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
@@ -1066,8 +1070,7 @@ Public Class FrmReadDBF
     End Sub
 
     Private Sub RB_Dskar_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_Dskar.CheckedChanged
-        If DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
-        If CustomGrid1.RowCount > 0 Then CustomGrid1.CurrentCell = CustomGrid1(0, 0)
+        ShowFirstColumns()
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
@@ -1141,8 +1144,7 @@ Public Class FrmReadDBF
     End Sub
     Private Sub LoadingTextFile()
 
-        If DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
-        If CustomGrid1.RowCount > 0 Then CustomGrid1.CurrentCell = CustomGrid1(0, 0)
+        ShowFirstColumns()
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
@@ -1533,8 +1535,7 @@ Public Class FrmReadDBF
     End Sub
 
     Private Sub RB_BMI_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_BMI.CheckedChanged
-        If DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
-        If CustomGrid1.RowCount > 0 Then CustomGrid1.CurrentCell = CustomGrid1(0, 0)
+        ShowFirstColumns()
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
