@@ -52,12 +52,16 @@ Public Class FrmReadDBF
     End Sub
 
     ''' <summary>
-    ''' Brings both grids back to their first column. Called before the grids are unbound wherever a
-    ''' user may have scrolled them: Mono cannot paint a grid that is unbound while scrolled right.
+    ''' Brings both grids back to their first column, with or without rows: each grid's horizontal
+    ''' scroll bar goes to its first position and raises Scroll there. Called before the grids are
+    ''' unbound wherever a user may have scrolled them: Mono cannot paint a grid that is unbound while
+    ''' scrolled right.
     ''' </summary>
     Private Sub ShowFirstColumns()
-        If DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
-        If CustomGrid1.RowCount > 0 Then CustomGrid1.CurrentCell = CustomGrid1(0, 0)
+        For Each bar As HScrollBar In {DataGridView1, CustomGrid1}.Select(Function(grid) grid.Controls.OfType(Of HScrollBar)().First())
+            bar.Value = 0
+            GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {New ScrollEventArgs(ScrollEventType.First, 0)})
+        Next
     End Sub
 
     Private Sub btn_run_Update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_run_Update.Click

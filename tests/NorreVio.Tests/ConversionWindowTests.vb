@@ -137,6 +137,17 @@ Public Class ConversionWindowTests
                    Converter.Refresh()
                End Sub)
         Assert.Equal(0, Converter.DataGridView1.ColumnCount)
+
+        ' So is a grid that shows no row: a file without records, scrolled right, then read again.
+        Dim empty As String = Path.Combine(Folder, "TORROLOR00.DBF")
+        Dim bytes As Byte() = File.ReadAllBytes("TORROLOR01.DBF")
+        Array.Clear(bytes, 4, 4)
+        File.WriteAllBytes(empty, bytes.Take(BitConverter.ToInt16(bytes, 8)).ToArray())
+        Ui.Run(Sub() Converter.btn_run_Update.PerformClick(), Ui.ChooseFile(empty))
+        Assert.Equal(0, Converter.DataGridView1.RowCount)
+        Ui.Run(Sub() Ui.ScrollRight(Converter.DataGridView1))
+        Load("DSKKAR01.DBF")
+        Assert.Equal(1, Converter.DataGridView1.RowCount)
     End Sub
 
     <Fact>

@@ -30,6 +30,15 @@ Public Class MainWindowTests
         Assert.Equal("شركت نمونه", Main.Cell(0, "DSK_NAME"))
         Assert.Equal("تهران ميدان آزادي", Main.Cell(0, "DSK_ADRS"))
         Assert.Equal("1234567890", Main.Cell(0, "DSK_ID"))
+        ' So is a grid that shows no row.
+        Ui.Run(Sub()
+                   Editor.MyCombobox2.SelectedItem = "DSK_ID"
+                   Editor.txt_Search.Text = "55"
+               End Sub)
+        Assert.Equal(0, Editor.DataGridView1.RowCount)
+        Ui.Run(Sub() Ui.ScrollRight(Editor.DataGridView1))
+        Main.Open(Main.CopyOf("DSKKAR01.DBF"))
+        Assert.Equal("/1", Editor.lbl_tedad.Text)
 
         ' Any other name is refused, unless the search box holds the keyword: then it opens read-only.
         Dim other As String = Main.CopyOf("TORROLOR01.DBF", "LIST.DBF")

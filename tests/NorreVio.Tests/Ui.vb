@@ -102,6 +102,13 @@ Public NotInheritable Class Ui
                End Sub
     End Function
 
+    ''' <summary>Drags a grid's horizontal scroll bar to its end, as a user does; the grid may have no rows.</summary>
+    Public Shared Sub ScrollRight(ByVal grid As DataGridView)
+        Dim bar As HScrollBar = grid.Controls.OfType(Of HScrollBar)().First()
+        bar.Value = bar.Maximum - bar.LargeChange + 1
+        GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {New ScrollEventArgs(ScrollEventType.ThumbPosition, bar.Value)})
+    End Sub
+
     Public Shared Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
