@@ -52,20 +52,20 @@ Public Class FrmReadDBF
     End Sub
 
     ''' <summary>
-    ''' Brings both grids back to their first column, with or without rows: each grid's horizontal
-    ''' scroll bar goes to its first position and raises Scroll there. Called before the grids are
-    ''' unbound wherever a user may have scrolled them: Mono cannot paint a grid that is unbound while
-    ''' scrolled right.
+    ''' Brings grids back to their first column, with or without rows: each grid's horizontal scroll
+    ''' bar goes to its first position and raises Scroll there. Called, here and in the main window,
+    ''' before grids are unbound wherever a user may have scrolled them: Mono cannot paint a grid
+    ''' that is unbound while scrolled right.
     ''' </summary>
-    Private Sub ShowFirstColumns()
-        For Each bar As HScrollBar In {DataGridView1, CustomGrid1}.Select(Function(grid) grid.Controls.OfType(Of HScrollBar)().First())
+    Friend Shared Sub ShowFirstColumns(ByVal ParamArray grids() As DataGridView)
+        For Each bar As HScrollBar In grids.Select(Function(grid) grid.Controls.OfType(Of HScrollBar)().First())
             bar.Value = 0
             GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {New ScrollEventArgs(ScrollEventType.First, 0)})
         Next
     End Sub
 
     Private Sub btn_run_Update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_run_Update.Click
-        ShowFirstColumns()
+        ShowFirstColumns(DataGridView1, CustomGrid1)
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
@@ -523,7 +523,7 @@ Public Class FrmReadDBF
     End Sub
     Public Sub CreatDBFfromTextFile()
         ds.Clear()
-        ShowFirstColumns()
+        ShowFirstColumns(DataGridView1, CustomGrid1)
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
@@ -1065,7 +1065,7 @@ Public Class FrmReadDBF
     ''' options clears the grids twice.
     ''' </summary>
     Private Sub RB_torrolor_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_torrolor.CheckedChanged
-        ShowFirstColumns()
+        ShowFirstColumns(DataGridView1, CustomGrid1)
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
@@ -1074,7 +1074,7 @@ Public Class FrmReadDBF
     End Sub
 
     Private Sub RB_Dskar_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_Dskar.CheckedChanged
-        ShowFirstColumns()
+        ShowFirstColumns(DataGridView1, CustomGrid1)
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
@@ -1148,7 +1148,7 @@ Public Class FrmReadDBF
     End Sub
     Private Sub LoadingTextFile()
 
-        ShowFirstColumns()
+        ShowFirstColumns(DataGridView1, CustomGrid1)
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
@@ -1539,7 +1539,7 @@ Public Class FrmReadDBF
     End Sub
 
     Private Sub RB_BMI_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_BMI.CheckedChanged
-        ShowFirstColumns()
+        ShowFirstColumns(DataGridView1, CustomGrid1)
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""

@@ -11,12 +11,9 @@ Partial Public Class frmDBFedit
     Private Sub btn_run_Update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_run_Update.Click
         ' Unbind both grids and empty all three field lists first. A cancelled or rejected open
         ' then leaves an empty form instead of the previous file's data.
-        ' The grid goes back to its first column first, with or without rows: its horizontal scroll
-        ' bar goes to its first position and raises Scroll there. Mono cannot paint a grid that is
-        ' unbound while scrolled right.
-        Dim bar As HScrollBar = DataGridView1.Controls.OfType(Of HScrollBar)().First()
-        bar.Value = 0
-        GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {New ScrollEventArgs(ScrollEventType.First, 0)})
+        ' The grid goes back to its first column first, with or without rows: Mono cannot paint a
+        ' grid that is unbound while scrolled right.
+        FrmReadDBF.ShowFirstColumns(DataGridView1)
         DataGridView1.DataMember = ""
         DataGridView1.DataSource = Nothing
         CustomGrid1.DataMember = ""
