@@ -79,7 +79,7 @@ Module Converter
 
             ' The template is copied only when it exists and the user answers Yes. In every other
             ' case End stops the whole application, with no further prompt.
-            If IO.File.Exists(Applocation & "\Data.dft") And fMsgBox.Show("فايل مربوط به اطلاعات سيستم موجود نیست آیا دوباره سازی شود؟", "اخطار", MessageBoxButtons.YesNo, MessageBoxIcon.Hand) = Windows.Forms.DialogResult.Yes Then
+            If IO.File.Exists(Applocation & "\Data.dft") AndAlso fMsgBox.Show("فايل مربوط به اطلاعات سيستم موجود نیست آیا دوباره سازی شود؟", "اخطار", MessageBoxButtons.YesNo, MessageBoxIcon.Hand) = Windows.Forms.DialogResult.Yes Then
                 IO.File.Copy(Applocation & "\data.dft", Datamdb)
             Else
                 End
@@ -237,12 +237,14 @@ Module Converter
                 ' Middle position: Substring(i + 1, 1) is always in range here, because the last
                 ' index is handled by the branch above.
                 If (Array.IndexOf(alp_bil, win___str.Substring(i - 1, 1)) = -1 And Array.IndexOf(arr_reghe, win___str.Substring(i - 1, 1)) = -1) Then
-                    If (Array.IndexOf(alp_bil, win___str.Substring(i + 1, 1)) = -1 Or Array.IndexOf(arr_right, win___str.Substring(i + 1, 1)) = -1) Then
+                    If (Array.IndexOf(alp_bil, win___str.Substring(i + 1, 1)) = -1 Or Array.IndexOf(arr_right, win___str.Substring(i + 1, 1)) <> -1) Then
                         If win___str.Substring(i + 1, 1) = " " Then
                             string___str = return_dos_code(win___str.Substring(i, 1), 3) & string___str
                         Else
                             string___str = return_dos_code(win___str.Substring(i, 1), 2) & string___str
                         End If
+                    ElseIf win___str.Substring(i, 1) = "ا" Then
+                        string___str = return_dos_code(win___str.Substring(i, 1), 1) & string___str
                     Else
                         string___str = return_dos_code(win___str.Substring(i, 1), 3) & string___str
                     End If
@@ -1182,9 +1184,6 @@ Module Converter
     ''' </summary>
     Public Function IsHijriDate(ByVal DDATE As String) As Boolean
 
-        ' Input is a two-digit year followed by month and day. Example: "02/05/10" becomes
-        ' "1402/05/10".
-        DDATE = "14" & DDATE
         Dim CMONTH, p_, CYEAR, CDAY As Integer
         Dim TEMP As String
 
@@ -1201,6 +1200,9 @@ Module Converter
             Exit Function
         End If
 
+        ' Input is a two-digit year followed by month and day. Example: "02/05/10" becomes
+        ' "1402/05/10".
+        DDATE = "14" & DDATE
         TEMP = DDATE
         ' The year, month and day characters must be digits, because they are assigned to Integer
         ' variables and non-digits raise a conversion error.

@@ -35,6 +35,9 @@ Public Class RulesTests
         Assert.Equal("2014", Converter.Dos2win(Chr(132) & Chr(129) & Chr(128) & Chr(130)))
         ' Lam-alef and hamza keep their DOS codes (242, 143) in the ANSI code page.
         Assert.Equal({242, 143}, Converter.win2dos("ءلا", 2).Select(Function(c) Asc(c)))
+        ' A letter before a digit or a bracket takes the shape it has at the end of the text.
+        Assert.Equal(Converter.win2dos("حسن", 3)(0), Converter.win2dos("حسن1", 4)(1))
+        Assert.Equal(Converter.win2dos("رضا", 3)(0), Converter.win2dos("رضا)", 4)(1))
         Assert.Equal("cba", Converter.f_sis("abc"))
     End Sub
 
