@@ -25,6 +25,7 @@ Public Class FormAboutMe
         ' ShowDialog blocks this window until the support form is closed.
         Dim frm As New FrmViewHemayat
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub FormAboutMe_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
