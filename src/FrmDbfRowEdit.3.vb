@@ -150,10 +150,9 @@ Partial Public Class FrmDbfRowEdit
     Private Sub txt_DSW_FNAME_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_DSW_FNAME.Leave
         STATEfIELD = lbl_DSW_FNAME.Text.Split("/")
         ' The yellow test uses the length of the win2dos result and compares it with Val of the
-        ' part before the slash. That part is the count written by the previous Leave, not the
-        ' limit. Val gives 0 for non-numeric text, so then any non-empty result turns the label
-        ' yellow.
-        If win2dos(txt_DSW_FNAME.Text, txt_DSW_FNAME.Text.Length).Length > Val(STATEfIELD(0)) Then
+        ' part after the slash, which is the limit. Val gives 0 for non-numeric text, so then any
+        ' non-empty result turns the label yellow.
+        If win2dos(txt_DSW_FNAME.Text, txt_DSW_FNAME.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_FNAME.ForeColor = Color.Yellow
         Else
             lbl_DSW_FNAME.ForeColor = Color.GreenYellow
@@ -167,7 +166,7 @@ Partial Public Class FrmDbfRowEdit
     Private Sub txt_DSW_LNAME_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_DSW_LNAME.Leave
 
         STATEfIELD = lbl_DSW_LNAME.Text.Split("/")
-        If win2dos(txt_DSW_LNAME.Text, txt_DSW_LNAME.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(txt_DSW_LNAME.Text, txt_DSW_LNAME.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_LNAME.ForeColor = Color.Yellow
         Else
             lbl_DSW_LNAME.ForeColor = Color.GreenYellow
@@ -178,7 +177,7 @@ Partial Public Class FrmDbfRowEdit
 
     Private Sub txt_DSW_DNAME_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_DSW_DNAME.Leave
         STATEfIELD = lbl_DSW_DNAME.Text.Split("/")
-        If win2dos(txt_DSW_DNAME.Text, txt_DSW_DNAME.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(txt_DSW_DNAME.Text, txt_DSW_DNAME.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_DNAME.ForeColor = Color.Yellow
         Else
             lbl_DSW_DNAME.ForeColor = Color.GreenYellow
@@ -189,7 +188,7 @@ Partial Public Class FrmDbfRowEdit
 
     Private Sub txt_DSW_IDNO_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_DSW_IDNO.Leave
         STATEfIELD = lbl_DSW_IDNO.Text.Split("/")
-        If win2dos(txt_DSW_IDNO.Text, txt_DSW_IDNO.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(txt_DSW_IDNO.Text, txt_DSW_IDNO.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_IDNO.ForeColor = Color.Yellow
         Else
             lbl_DSW_IDNO.ForeColor = Color.GreenYellow
@@ -200,7 +199,7 @@ Partial Public Class FrmDbfRowEdit
 
     Private Sub txt_DSW_IDPLC_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_DSW_IDPLC.Leave
         STATEfIELD = lbl_DSW_IDPLC.Text.Split("/")
-        If win2dos(txt_DSW_IDPLC.Text, txt_DSW_IDPLC.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(txt_DSW_IDPLC.Text, txt_DSW_IDPLC.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_IDPLC.ForeColor = Color.Yellow
         Else
             lbl_DSW_IDPLC.ForeColor = Color.GreenYellow
@@ -235,7 +234,7 @@ Partial Public Class FrmDbfRowEdit
 
     Private Sub txt_DSW_SEX_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_DSW_SEX.Leave
         STATEfIELD = lbl_DSW_SEX.Text.Split("/")
-        If win2dos(txt_DSW_SEX.Text, txt_DSW_SEX.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(txt_DSW_SEX.Text, txt_DSW_SEX.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_SEX.ForeColor = Color.Yellow
         Else
             lbl_DSW_SEX.ForeColor = Color.GreenYellow
@@ -246,7 +245,7 @@ Partial Public Class FrmDbfRowEdit
 
     Private Sub txt_DSW_NAT_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_DSW_NAT.Leave
         STATEfIELD = lbl_DSW_NAT.Text.Split("/")
-        If win2dos(txt_DSW_NAT.Text, txt_DSW_NAT.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(txt_DSW_NAT.Text, txt_DSW_NAT.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_NAT.ForeColor = Color.Yellow
         Else
             lbl_DSW_NAT.ForeColor = Color.GreenYellow
@@ -257,7 +256,7 @@ Partial Public Class FrmDbfRowEdit
 
     Private Sub txt_DSW_OCP_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_DSW_OCP.Leave
         STATEfIELD = lbl_DSW_OCP.Text.Split("/")
-        If win2dos(txt_DSW_OCP.Text, txt_DSW_OCP.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(txt_DSW_OCP.Text, txt_DSW_OCP.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_OCP.ForeColor = Color.Yellow
         Else
             lbl_DSW_OCP.ForeColor = Color.GreenYellow
@@ -304,7 +303,7 @@ Partial Public Class FrmDbfRowEdit
         End If
         STATEfIELD = Lbl_PER_NATCOD.Text.Split("/")
         ' There is no Else branch, so a value within length keeps the colour chosen by IsCodeMeli.
-        If win2dos(TXT_PER_NATCOD.Text, TXT_PER_NATCOD.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(TXT_PER_NATCOD.Text, TXT_PER_NATCOD.Text.Length).Length > Val(STATEfIELD(1)) Then
             Lbl_PER_NATCOD.ForeColor = Color.Yellow
 
         End If
