@@ -25,41 +25,40 @@ Partial Public Class FrmDbfRowEdit
         STATEfIELD = lbl_DSW_ID1.Text.Split("/")
         lbl_DSW_ID1.Text = txt_DSW_ID1.Text.Length.ToString & "/" & STATEfIELD(1)
         STATEfIELD = lbl_DSW_FNAME.Text.Split("/")
-        ' The length after win2dos is tested, not the typed length. Val reads the number before
+        ' The length after win2dos is tested, not the typed length. Val reads the number after
         ' the slash and gives 0 when that part is empty or not numeric, so any non-empty converted
         ' text then turns the label yellow.
-        If win2dos(txt_DSW_FNAME.Text, txt_DSW_FNAME.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(txt_DSW_FNAME.Text, txt_DSW_FNAME.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_FNAME.ForeColor = Color.Yellow
         Else
             lbl_DSW_FNAME.ForeColor = Color.GreenYellow
         End If
-        ' The label text is rewritten after the check because the check reads the number as it
-        ' stood before this refresh.
+        ' The label text is rewritten after the check, keeping the limit after the slash.
         lbl_DSW_FNAME.Text = txt_DSW_FNAME.Text.Length.ToString & "/" & STATEfIELD(1)
 
         STATEfIELD = lbl_DSW_LNAME.Text.Split("/")
-        If win2dos(txt_DSW_LNAME.Text, txt_DSW_LNAME.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(txt_DSW_LNAME.Text, txt_DSW_LNAME.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_LNAME.ForeColor = Color.Yellow
         Else
             lbl_DSW_LNAME.ForeColor = Color.GreenYellow
         End If
         lbl_DSW_LNAME.Text = txt_DSW_LNAME.Text.Length.ToString & "/" & STATEfIELD(1)
         STATEfIELD = lbl_DSW_DNAME.Text.Split("/")
-        If win2dos(txt_DSW_DNAME.Text, txt_DSW_DNAME.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(txt_DSW_DNAME.Text, txt_DSW_DNAME.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_DNAME.ForeColor = Color.Yellow
         Else
             lbl_DSW_DNAME.ForeColor = Color.GreenYellow
         End If
         lbl_DSW_DNAME.Text = txt_DSW_DNAME.Text.Length.ToString & "/" & STATEfIELD(1)
         STATEfIELD = lbl_DSW_IDNO.Text.Split("/")
-        If win2dos(txt_DSW_IDNO.Text, txt_DSW_IDNO.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(txt_DSW_IDNO.Text, txt_DSW_IDNO.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_IDNO.ForeColor = Color.Yellow
         Else
             lbl_DSW_IDNO.ForeColor = Color.GreenYellow
         End If
         lbl_DSW_IDNO.Text = txt_DSW_IDNO.Text.Length.ToString & "/" & STATEfIELD(1)
         STATEfIELD = lbl_DSW_IDPLC.Text.Split("/")
-        If win2dos(txt_DSW_IDPLC.Text, txt_DSW_IDPLC.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(txt_DSW_IDPLC.Text, txt_DSW_IDPLC.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_IDPLC.ForeColor = Color.Yellow
         Else
             lbl_DSW_IDPLC.ForeColor = Color.GreenYellow
@@ -85,21 +84,21 @@ Partial Public Class FrmDbfRowEdit
         STATEfIELD = lbl_DSW_BDATE.Text.Split("/")
         lbl_DSW_BDATE.Text = txt_DSW_BDATE.Text.Length.ToString & "/" & STATEfIELD(1)
         STATEfIELD = lbl_DSW_SEX.Text.Split("/")
-        If win2dos(txt_DSW_SEX.Text, txt_DSW_SEX.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(txt_DSW_SEX.Text, txt_DSW_SEX.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_SEX.ForeColor = Color.Yellow
         Else
             lbl_DSW_SEX.ForeColor = Color.GreenYellow
         End If
         lbl_DSW_SEX.Text = txt_DSW_SEX.Text.Length.ToString & "/" & STATEfIELD(1)
         STATEfIELD = lbl_DSW_NAT.Text.Split("/")
-        If win2dos(txt_DSW_NAT.Text, txt_DSW_NAT.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(txt_DSW_NAT.Text, txt_DSW_NAT.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_NAT.ForeColor = Color.Yellow
         Else
             lbl_DSW_NAT.ForeColor = Color.GreenYellow
         End If
         lbl_DSW_NAT.Text = txt_DSW_NAT.Text.Length.ToString & "/" & STATEfIELD(1)
         STATEfIELD = lbl_DSW_OCP.Text.Split("/")
-        If win2dos(txt_DSW_OCP.Text, txt_DSW_OCP.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(txt_DSW_OCP.Text, txt_DSW_OCP.Text.Length).Length > Val(STATEfIELD(1)) Then
             lbl_DSW_OCP.ForeColor = Color.Yellow
         Else
             lbl_DSW_OCP.ForeColor = Color.GreenYellow
@@ -131,7 +130,7 @@ Partial Public Class FrmDbfRowEdit
         STATEfIELD = Lbl_PER_NATCOD.Text.Split("/")
         ' There is no Else here, so a length that passes keeps the red or green set by IsCodeMeli.
         ' When the length check fails, yellow replaces red.
-        If win2dos(TXT_PER_NATCOD.Text, TXT_PER_NATCOD.Text.Length).Length > Val(STATEfIELD(0)) Then
+        If win2dos(TXT_PER_NATCOD.Text, TXT_PER_NATCOD.Text.Length).Length > Val(STATEfIELD(1)) Then
             Lbl_PER_NATCOD.ForeColor = Color.Yellow
         End If
         Lbl_PER_NATCOD.Text = TXT_PER_NATCOD.Text.Length.ToString & "/" & STATEfIELD(1)

@@ -154,7 +154,7 @@ Public Class MainWindowTests
                    total = edit.SUM_DSW_MAZ.Text
                    edit.DialogResult = DialogResult.Cancel
                End Sub)
-        Assert.Equal({Color.GreenYellow, Color.GreenYellow, Color.GreenYellow, Color.Yellow, Color.Red, Color.Red}, colours)
+        Assert.Equal({Color.GreenYellow, Color.GreenYellow, Color.GreenYellow, Color.GreenYellow, Color.Red, Color.Red}, colours)
         Assert.Equal("93,000,000", total)
         Assert.Equal("علي", Main.Cell(0, "DSW_FNAME"))
     End Sub
