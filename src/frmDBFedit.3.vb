@@ -180,6 +180,7 @@ Partial Public Class frmDBFedit
                 End If
             Next
         End If
+        FrmRedactCar.Dispose()
     End Sub
 #End Region
 End Class
