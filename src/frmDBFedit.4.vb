@@ -381,8 +381,8 @@ Partial Public Class frmDBFedit
 
                 Next
                 ' The totals are taken from the dialog's sum boxes after the row is written, not
-                ' recomputed from the grid. Only these six totals are read back. MY_DSK_TDD keeps
-                ' the value it had before the dialog opened.
+                ' recomputed from the grid. All seven totals are read back.
+                MY_DSK_TDD = Frm.SUM_DSW_DD.NormalValue
                 MY_DSK_TBIME = Frm.SUM_DSW_BIME.NormalValue
                 MY_DSK_TMAH = Frm.SUM_DSW_MAH.NormalValue
                 MY_DSK_TMASH = Frm.SUM_DSW_MASH.NormalValue
@@ -391,6 +391,7 @@ Partial Public Class frmDBFedit
                 MY_DSK_TTOTL = Frm.SUM_DSW_TOTL.NormalValue
 
             End If
+            Frm.Dispose()
 
 
     End Sub
