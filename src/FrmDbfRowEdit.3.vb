@@ -18,9 +18,7 @@ Partial Public Class FrmDbfRowEdit
     ''' the field's value.
     ''' </summary>
     Private Sub txt_DSW_ROOZ_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_DSW_ROOZ.Enter
-        ' This value goes through ToString and CDbl before being subtracted. The MAZ, MAH, MASH,
-        ' TOTL and BIME handlers subtract NormalValue directly.
-        Converter.MY_DSK_TROOZ -= (CDbl(txt_DSW_ROOZ.NormalValue.ToString))
+        Converter.MY_DSK_TROOZ -= (txt_DSW_ROOZ.NormalValue)
         ' The Double total is turned into text by implicit conversion. ThousandSeparator is then
         ' set again on every update.
         Me.SUM_DSW_ROOZ.Text = Converter.MY_DSK_TROOZ
@@ -28,7 +26,7 @@ Partial Public Class FrmDbfRowEdit
     End Sub
 
     Private Sub txt_DSW_ROOZ_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_DSW_ROOZ.Leave
-        Converter.MY_DSK_TROOZ += (CDbl(txt_DSW_ROOZ.NormalValue.ToString))
+        Converter.MY_DSK_TROOZ += (txt_DSW_ROOZ.NormalValue)
         Me.SUM_DSW_ROOZ.Text = Converter.MY_DSK_TROOZ
         SUM_DSW_ROOZ.ThousandSeparator = True
     End Sub
@@ -98,10 +96,7 @@ Partial Public Class FrmDbfRowEdit
     End Sub
 
     Private Sub txt_DSW_DD_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_DSW_DD.Enter
-        ' Enter converts through CDbl, but the matching Leave adds NormalValue as it is. Both must
-        ' yield the same number for the total to return to its old value when the field is
-        ' unchanged.
-        Converter.MY_DSK_TDD -= (CDbl(txt_DSW_DD.NormalValue.ToString))
+        Converter.MY_DSK_TDD -= (txt_DSW_DD.NormalValue)
         SUM_DSW_DD.Text = Converter.MY_DSK_TDD
         SUM_DSW_DD.ThousandSeparator = True
     End Sub
