@@ -1182,15 +1182,15 @@ Module Converter
     ''' <summary>
     ''' Returns True when the date fails a check and False when every check passes.
     ''' </summary>
-    Public Function IsHijriDate(ByVal DDATE As String) As Boolean
+    Public Function IsInvalidHijriDate(ByVal DDATE As String) As Boolean
 
         Dim CMONTH, p_, CYEAR, CDAY As Integer
         Dim TEMP As String
 
-        IsHijriDate = False
+        IsInvalidHijriDate = False
 
         If DDATE = Nothing Then
-            IsHijriDate = 1
+            IsInvalidHijriDate = 1
             Exit Function
         ElseIf DDATE = "    /  /  " Then
             Exit Function
@@ -1209,20 +1209,20 @@ Module Converter
         CYEAR = Left(TEMP, 4)
 
         If Val(CYEAR) = 0 Or Val(CYEAR) < 1300 Then
-            IsHijriDate = 1
+            IsInvalidHijriDate = 1
             Exit Function
         End If
 
         ' Only the 10-character form "yyyy/mm/dd" gets past this length check.
         If Len(Trim(TEMP)) <> 10 Then
-            IsHijriDate = 1
+            IsInvalidHijriDate = 1
             Exit Function
         End If
 
         ' In "1402/05/10" the first slash is at position 5.
         p_ = InStr(1, TEMP, "/", CompareMethod.Text)
         If p_ <> 3 And p_ <> 5 Then
-            IsHijriDate = 1
+            IsInvalidHijriDate = 1
             Exit Function
         ElseIf p_ = 3 Then
             TEMP = Trim("13" & TEMP)
@@ -1231,7 +1231,7 @@ Module Converter
         ' The second slash is searched from position 6. In "1402/05/10" it is found at 8.
         p_ = InStr(6, TEMP, "/", CompareMethod.Text)
         If p_ < 7 Or p_ > 8 Then
-            IsHijriDate = 1
+            IsInvalidHijriDate = 1
             Exit Function
         ElseIf p_ = 7 Then
             TEMP = Trim(Left(TEMP, 5) & "0" & Mid(TEMP, 6, Len(TEMP)))
@@ -1240,7 +1240,7 @@ Module Converter
         ' Example: Mid("1402/05/10", 6, 2) = "05", which is month 5.
         CMONTH = Mid(TEMP, 6, 2)
         If CMONTH <= 0 Or CMONTH > 12 Then
-            IsHijriDate = 1
+            IsInvalidHijriDate = 1
             Exit Function
         End If
 
@@ -1252,16 +1252,16 @@ Module Converter
         ' Day 0 is rejected. Months 1 to 6 allow up to 31 days and months 7 to 12 up to 30, so
         ' 1402/06/31 passes and 1402/07/31 fails.
         If Val(CDAY) = 0 Then
-            IsHijriDate = 1
+            IsInvalidHijriDate = 1
             Exit Function
         ElseIf Val(CMONTH) < 7 And Val(CDAY) > 31 Or
             Val(CMONTH) >= 7 And Val(CDAY) > 30 Then
-            IsHijriDate = 1
+            IsInvalidHijriDate = 1
             Exit Function
         End If
 
         ' 0 converts to False, which means the date is valid.
-        IsHijriDate = 0
+        IsInvalidHijriDate = 0
 
     End Function
 

@@ -64,9 +64,9 @@ Partial Public Class FrmDbfRowEdit
             lbl_DSW_IDPLC.ForeColor = Color.GreenYellow
         End If
         lbl_DSW_IDPLC.Text = txt_DSW_IDPLC.Text.Length.ToString & "/" & STATEfIELD(1)
-        ' Red is set when IsHijriDate returns True and GreenYellow when it returns False. The same
-        ' rule holds for the BDATE, SDATE and EDATE fields.
-        If IsHijriDate(txt_DSW_IDATE.Text) = False Then
+        ' Red is set when IsInvalidHijriDate returns True and GreenYellow when it returns False. The
+        ' same rule holds for the BDATE, SDATE and EDATE fields.
+        If IsInvalidHijriDate(txt_DSW_IDATE.Text) = False Then
             lbl_DSW_IDATE.ForeColor = Color.GreenYellow
         Else
             lbl_DSW_IDATE.ForeColor = Color.Red
@@ -76,7 +76,7 @@ Partial Public Class FrmDbfRowEdit
         STATEfIELD = lbl_DSW_IDATE.Text.Split("/")
         lbl_DSW_IDATE.Text = txt_DSW_IDATE.Text.Length.ToString & "/" & STATEfIELD(1)
         '************* BDATE ******************
-        If IsHijriDate(txt_DSW_BDATE.Text) = False Then
+        If IsInvalidHijriDate(txt_DSW_BDATE.Text) = False Then
             lbl_DSW_BDATE.ForeColor = Color.GreenYellow
         Else
             lbl_DSW_BDATE.ForeColor = Color.Red
@@ -105,7 +105,7 @@ Partial Public Class FrmDbfRowEdit
         End If
         lbl_DSW_OCP.Text = txt_DSW_OCP.Text.Length.ToString & "/" & STATEfIELD(1)
         '*******************SDATE ******************
-        If IsHijriDate(txt_DSW_SDATE.Text) = False Then
+        If IsInvalidHijriDate(txt_DSW_SDATE.Text) = False Then
             lbl_DSW_SDATE.ForeColor = Color.GreenYellow
         Else
             lbl_DSW_SDATE.ForeColor = Color.Red
@@ -113,7 +113,7 @@ Partial Public Class FrmDbfRowEdit
         STATEfIELD = lbl_DSW_SDATE.Text.Split("/")
         lbl_DSW_SDATE.Text = txt_DSW_SDATE.Text.Length.ToString & "/" & STATEfIELD(1)
         '*******************EDATE ******************
-        If IsHijriDate(txt_DSW_EDATE.Text) = False Then
+        If IsInvalidHijriDate(txt_DSW_EDATE.Text) = False Then
             lbl_DSW_EDATE.ForeColor = Color.GreenYellow
         Else
             lbl_DSW_EDATE.ForeColor = Color.Red
@@ -136,7 +136,7 @@ Partial Public Class FrmDbfRowEdit
         Lbl_PER_NATCOD.Text = TXT_PER_NATCOD.Text.Length.ToString & "/" & STATEfIELD(1)
 
 
-        If IsHijriDate(txt_DSW_SDATE.Text) = False Then
+        If IsInvalidHijriDate(txt_DSW_SDATE.Text) = False Then
             lbl_DSW_SDATE.ForeColor = Color.GreenYellow
         Else
             lbl_DSW_SDATE.ForeColor = Color.Red

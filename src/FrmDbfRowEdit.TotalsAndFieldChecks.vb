@@ -204,9 +204,9 @@ Partial Public Class FrmDbfRowEdit
     End Sub
 
     Private Sub txt_DSW_IDATE_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_DSW_IDATE.Leave
-        ' The colour depends only on what IsHijriDate returns. Length plays no part in it for date
-        ' fields, and the label text is rewritten after the colour is set.
-        If Not IsHijriDate(txt_DSW_IDATE.Text) Then
+        ' The colour depends only on what IsInvalidHijriDate returns. Length plays no part in it for
+        ' date fields, and the label text is rewritten after the colour is set.
+        If Not IsInvalidHijriDate(txt_DSW_IDATE.Text) Then
             lbl_DSW_IDATE.ForeColor = Color.GreenYellow
         Else
             lbl_DSW_IDATE.ForeColor = Color.Red
@@ -217,7 +217,7 @@ Partial Public Class FrmDbfRowEdit
     End Sub
 
     Private Sub txt_DSW_BDATE_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_DSW_BDATE.Leave
-        If Not IsHijriDate(txt_DSW_BDATE.Text) Then
+        If Not IsInvalidHijriDate(txt_DSW_BDATE.Text) Then
             lbl_DSW_BDATE.ForeColor = Color.GreenYellow
         Else
             lbl_DSW_BDATE.ForeColor = Color.Red
@@ -261,7 +261,7 @@ Partial Public Class FrmDbfRowEdit
     End Sub
 
     Private Sub txt_DSW_SDATE_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_DSW_SDATE.Leave
-        If Not IsHijriDate(txt_DSW_SDATE.Text) Then
+        If Not IsInvalidHijriDate(txt_DSW_SDATE.Text) Then
             lbl_DSW_SDATE.ForeColor = Color.GreenYellow
         Else
             lbl_DSW_SDATE.ForeColor = Color.Red
@@ -272,7 +272,7 @@ Partial Public Class FrmDbfRowEdit
     End Sub
 
     Private Sub txt_DSW_EDATE_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_DSW_EDATE.Leave
-        If Not IsHijriDate(txt_DSW_EDATE.Text) Then
+        If Not IsInvalidHijriDate(txt_DSW_EDATE.Text) Then
             lbl_DSW_EDATE.ForeColor = Color.GreenYellow
         Else
             lbl_DSW_EDATE.ForeColor = Color.Red
@@ -311,7 +311,7 @@ Partial Public Class FrmDbfRowEdit
     ''' Lbl_PER_NATCOD but rewrites the text of lbl_DSW_SDATE.
     ''' </summary>
     Private Sub lbl_DSW_SDATE_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_DSW_SDATE.Leave
-        If Not IsHijriDate(txt_DSW_SDATE.Text) Then
+        If Not IsInvalidHijriDate(txt_DSW_SDATE.Text) Then
             Lbl_PER_NATCOD.ForeColor = Color.GreenYellow
         Else
             Lbl_PER_NATCOD.ForeColor = Color.Red

@@ -13,13 +13,13 @@ Public Class RulesTests
 
     <Fact>
     Public Sub HijriDateIsTrueForEveryWrongDate()
-        Assert.False(Converter.IsHijriDate("02/06/31"))
-        Assert.False(Converter.IsHijriDate("02/12/30"))
-        Assert.True(Converter.IsHijriDate("02/07/31"))
-        Assert.True(Converter.IsHijriDate("02/13/01"))
-        Assert.True(Converter.IsHijriDate("02/05/00"))
-        Assert.True(Converter.IsHijriDate("020510"))
-        Assert.True(Converter.IsHijriDate(""))
+        Assert.False(Converter.IsInvalidHijriDate("02/06/31"))
+        Assert.False(Converter.IsInvalidHijriDate("02/12/30"))
+        Assert.True(Converter.IsInvalidHijriDate("02/07/31"))
+        Assert.True(Converter.IsInvalidHijriDate("02/13/01"))
+        Assert.True(Converter.IsInvalidHijriDate("02/05/00"))
+        Assert.True(Converter.IsInvalidHijriDate("020510"))
+        Assert.True(Converter.IsInvalidHijriDate(""))
     End Sub
 
     <Fact>
