@@ -1077,8 +1077,7 @@ Module Converter
         Dim fromEncoding As System.Text.Encoding = System.Text.Encoding.Default
         Dim toEncoding As System.Text.Encoding = System.Text.Encoding.GetEncoding("windows-1256")
         Dim fromByteString As Byte() = fromEncoding.GetBytes(read)
-        Dim ToByteString As String = toEncoding.GetString(fromByteString)
-        Return ToByteString
+        Return toEncoding.GetString(fromByteString)
     End Function
     ''' <summary>
     ''' Returns the characters in reverse order. Example: "abc" becomes "cba".
