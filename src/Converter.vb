@@ -237,12 +237,8 @@ Module Converter
                 ' Middle position: Substring(i + 1, 1) is always in range here, because the last
                 ' index is handled by the branch above.
                 If (Array.IndexOf(alp_bil, win___str.Substring(i - 1, 1)) = -1 And Array.IndexOf(arr_reghe, win___str.Substring(i - 1, 1)) = -1) Then
-                    If (Array.IndexOf(alp_bil, win___str.Substring(i + 1, 1)) = -1 Or Array.IndexOf(arr_right, win___str.Substring(i + 1, 1)) <> -1) Then
-                        If win___str.Substring(i + 1, 1) = " " Then
-                            string___str = return_dos_code(win___str.Substring(i, 1), 3) & string___str
-                        Else
-                            string___str = return_dos_code(win___str.Substring(i, 1), 2) & string___str
-                        End If
+                    If Array.IndexOf(alp_bil, win___str.Substring(i + 1, 1)) = -1 Then
+                        string___str = return_dos_code(win___str.Substring(i, 1), 2) & string___str
                     ElseIf win___str.Substring(i, 1) = "ا" Then
                         string___str = return_dos_code(win___str.Substring(i, 1), 1) & string___str
                     Else
