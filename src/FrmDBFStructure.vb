@@ -388,6 +388,9 @@ Private Structure FieldDescriptor
                     Case "F"c
                         'Float
                         col = New DataColumn(field.fieldName, GetType(Double))
+                    Case Else
+                        'No column for this field, as the record loop skips it
+                        Continue For
                 End Select
 
                 'Add column to datatable
@@ -464,8 +467,8 @@ Private Structure FieldDescriptor
                             ' These eight bytes are read whatever fieldLen says.
                             milliSeconds = drd.ReadInt32() * 10000L
 
-                            'Calculate date and add milliseconds
-                            row(currentField) = JulianToDateTime(days).AddTicks(milliSeconds)
+                            'Calculate date and add milliseconds; a blank field (day 0) stays DBNull
+                            If days > 0 Then row(currentField) = JulianToDateTime(days).AddTicks(milliSeconds)
                         Case "D"c
                             'Date
                             tmpYear = System.Text.Encoding.ASCII.GetString(drd.ReadBytes(4))
@@ -516,6 +519,7 @@ Private Structure FieldDescriptor
                         ' handled types and stays in step with the columns created for them.
                         Case Else
                             'skip this field
+                            drd.ReadBytes(field.fieldLen)
                             Continue For
                     End Select
 

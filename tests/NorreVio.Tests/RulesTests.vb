@@ -68,5 +68,20 @@ Public Class RulesTests
         Assert.Equal(1234.5D, CDec(table.Rows(0)("AMOUNT")))
         Assert.Equal("2", reader.DS_DBFStructure1.DBF_Structure.Rows(4)("Decimal"))
         Assert.Equal(0, reader.ReadDBF("MISSING.DBF").Columns.Count)
+
+        ' A field of a type with no column, here a memo before the others, is passed over with its
+        ' bytes; a blank time (day number 0) is DBNull.
+        Dim bytes As Byte() = File.ReadAllBytes("TYPES.DBF")
+        Dim copy As String = Path.GetTempFileName()
+        bytes(32 + 11) = Asc("M")
+        File.WriteAllBytes(copy, bytes)
+        Dim memo As DataTable = New FrmDBFStructure().ReadDBF(copy)
+        Assert.Equal(4, memo.Columns.Count)
+        Assert.Equal(New DateTime(1980, 5, 10), memo.Rows(0)("BORN"))
+        bytes(32 + 11) = Asc("T")
+        Array.Clear(bytes, 193 + 2 * 38 + 1, 8)
+        File.WriteAllBytes(copy, bytes)
+        Assert.Equal(DBNull.Value, New FrmDBFStructure().ReadDBF(copy).Rows(1)("WHEN"))
+        File.Delete(copy)
     End Sub
 End Class
