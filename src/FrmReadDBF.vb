@@ -92,6 +92,7 @@ Public Class FrmReadDBF
             struType.Clear()
             struSize.Clear()
             struAdrs.Clear()
+            struDesi.Clear()
             nmbField = 0
             MyCombobox3.Items.Clear()
             If FD.FileName.Length > 0 Then
@@ -436,6 +437,9 @@ Public Class FrmReadDBF
                     ' Shorter values are right-aligned with leading spaces up to the field width,
                     ' so "AB" in a 5-wide field becomes "   AB".
                     txtline = Space((n - txtline.Length)) & txtline
+                Else
+                    ' Longer values are cut to the field width, so the record keeps its length.
+                    txtline = Mid(txtline, 1, n)
                 End If
                 ColList.Clear()
                 For ii As Integer = 0 To txtline.Length - 1
@@ -781,6 +785,7 @@ Public Class FrmReadDBF
             struType.Clear()
             struSize.Clear()
             struAdrs.Clear()
+            struDesi.Clear()
             nmbField = 0
             MyCombobox3.Items.Clear()
             If ofd.Length > 0 Then
@@ -1174,8 +1179,8 @@ Public Class FrmReadDBF
                 obj_oledb_da.Fill(ds, "Stocks")
 
                 DataGridView1.DataSource = ds
-                dt = ds.Tables(0)
-                RecCount = ds.Tables(0).Rows.Count
+                dt = ds.Tables("Stocks")
+                RecCount = ds.Tables("Stocks").Rows.Count
                 DataGridView1.DataMember = "Stocks"
                 obj_oledb_connect.Close()
             Catch ex As Exception
@@ -1279,8 +1284,8 @@ Public Class FrmReadDBF
     End Function
     ''' <summary>
     ''' Builds CREATE TABLE from every structure row, ticked or not. C and M become nvarchar of the
-    ''' field size, N becomes float and L becomes bit. Rows A (C, 10), B (N) and C (L) give "[A]
-    ''' nvarchar( 10),[B] float ,[C] bit )".
+    ''' field size, N becomes float and L becomes bit; any other type is left out. Rows A (C, 10), B
+    ''' (N) and C (L) give "[A] nvarchar( 10),[B] float ,[C] bit )".
     ''' </summary>
     Private Function createSQLScript(ByVal TB_name As String) As String
         Dim sqlstr As String = "Create table  " & QuoteName(TB_name) & " ("
@@ -1304,6 +1309,8 @@ Public Class FrmReadDBF
                     sqlstr = sqlstr & QuoteName(DfRow.Cells(6).Value.ToString) & " nvarchar( " & CInt(DfRow.Cells(3).Value).ToString & ")"
                 Case "L"
                     sqlstr = sqlstr & QuoteName(DfRow.Cells(6).Value.ToString) & " bit "
+                Case Else
+                    Continue For
             End Select
             If dfr < drs Then
                 sqlstr = sqlstr + ","
@@ -1313,7 +1320,7 @@ Public Class FrmReadDBF
 
 
         Next
-        sqlstr = sqlstr + ")"
+        sqlstr = sqlstr.TrimEnd(","c) + ")"
 
 
         Return (sqlstr)
@@ -1413,7 +1420,7 @@ Public Class FrmReadDBF
                         rowValues.Add(CStr(IIf(IsDBNull(tableRow.Item(ArrListColumn(i))) = True, "", tableRow.Item(ArrListColumn(i)))))
                     Case "L"
                         Rowstr = Rowstr & "@p" & rowValues.Count.ToString
-                        rowValues.Add(IIf(IsDBNull(tableRow.Item(ArrListColumn(i))) = True, 0, IIf(tableRow.Item(ArrListColumn(i)) = True, "1", "0")))
+                        rowValues.Add(If(IsDBNull(tableRow.Item(ArrListColumn(i))) = True, 0, IIf(tableRow.Item(ArrListColumn(i)) = True, "1", "0")))
 
                 End Select
 
@@ -1671,6 +1678,7 @@ Public Class FrmReadDBF
                "Data Source=" & ofd.FileName & ";" & _
                "Extended Properties=""Excel 8.0;"""
         slist = LoadSchemaFromFile(ofd.FileName, cnstr)
+        If slist Is Nothing Then Exit Sub
         Dim st As String
         For Sheetn = 0 To slist.Length - 1
             st = st & slist(Sheetn) & " و "
@@ -1692,9 +1700,9 @@ Public Class FrmReadDBF
         Try
             DataGridView1.DataSource = ds
             da.Fill(ds)
-            dt = ds.Tables(0)
-            RecCount = ds.Tables(0).Rows.Count
-            DataGridView1.DataMember = ds.Tables(0).TableName
+            dt = ds.Tables(OleDbDataAdapter.DefaultSourceTableName)
+            RecCount = dt.Rows.Count
+            DataGridView1.DataMember = dt.TableName
             Dim sw As System.IO.StreamWriter = New System.IO.StreamWriter("c:\bimeh\ExcelFile.TXT", False, System.Text.Encoding.UTF8)
             sw.WriteLine()
 

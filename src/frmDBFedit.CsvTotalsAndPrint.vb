@@ -12,12 +12,12 @@ Partial Public Class frmDBFedit
         ' Export only runs while editing is enabled.
         If Not btn_edit.Enabled Then Exit Sub
         ' The first eight (TORROLOR) or six (DSKKAR) characters of the file name pick the layout.
-        ' TORROLOR rows need at least 27 grid columns and DSKKAR rows at least 22. Substring(0, 8)
+        ' TORROLOR rows need at least 27 grid columns and DSKKAR rows at least 23. Substring(0, 8)
         ' requires the button text to be at least eight characters long.
         If btn_filename.Text.ToUpper.Trim.Substring(0, 8) = "TORROLOR" And DataGridView1.ColumnCount < 27 Then
             fMsgBox.Show("ساختار فایل اشکال دارد") : Exit Sub
         End If
-        If btn_filename.Text.ToUpper.Trim.Substring(0, 6) = "DSKKAR" And DataGridView1.ColumnCount < 22 Then
+        If btn_filename.Text.ToUpper.Trim.Substring(0, 6) = "DSKKAR" And DataGridView1.ColumnCount < 23 Then
             fMsgBox.Show("ساختار فایل اشکال دارد") : Exit Sub
         End If
         SaveFileDialog1.Filter = "TEXT Files (*.csv)|*.csv"
@@ -75,7 +75,7 @@ Partial Public Class frmDBFedit
                       """" & cells.Cells(26).Value.ToString & """"
                 End If
                 If Tpofile = "DSKKAR" Then
-                    If DataGridView1.ColumnCount < 22 Then Exit Sub
+                    If DataGridView1.ColumnCount < 23 Then Exit Sub
                     txt = """" & cells.Cells(0).Value.ToString & """" & sepCHAR & _
                     """" & cells.Cells(1).Value.ToString & """" & sepCHAR & _
                     """" & cells.Cells(2).Value.ToString & """" & sepCHAR & _

@@ -99,6 +99,7 @@ Partial Public Class frmDBFedit
             struType.Clear()
             struSize.Clear()
             struAdrs.Clear()
+            struDesi.Clear()
             nmbField = 0
             MyCombobox3.Items.Clear()
 
@@ -230,6 +231,7 @@ Partial Public Class frmDBFedit
             struType.Clear()
             struSize.Clear()
             struAdrs.Clear()
+            struDesi.Clear()
             nmbField = 0
             MyCombobox3.Items.Clear()
 

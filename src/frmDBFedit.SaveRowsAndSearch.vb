@@ -36,13 +36,13 @@ Partial Public Class frmDBFedit
 
         ' The checks read the first eight (TORROLOR) and six (DSKKAR) characters of the button
         ' text, so a file name shorter than eight characters throws here. A TORROLOR export reads
-        ' cells 0 to 26, so it needs at least 27 columns.
+        ' cells 0 to 26, so it needs at least 27 columns; a DSKKAR export reads cells 0 to 22.
         If btn_filename.Text.ToUpper.Trim.Substring(0, 8) = "TORROLOR" And DataGridView1.ColumnCount < 27 Then
             fMsgBox.Show("ساختار فایل اشکال دارد")
             Exit Sub
         End If
 
-        If btn_filename.Text.ToUpper.Trim.Substring(0, 6) = "DSKKAR" And DataGridView1.ColumnCount < 22 Then
+        If btn_filename.Text.ToUpper.Trim.Substring(0, 6) = "DSKKAR" And DataGridView1.ColumnCount < 23 Then
             fMsgBox.Show("ساختار فایل اشکال دارد")
             Exit Sub
         End If

@@ -96,6 +96,14 @@ Public Class ConversionWindowTests
         Assert.Equal(23, written.Columns.Count)
         Assert.Equal(Cell(0, "DSK_NAME"), written.Rows(0)("DSK_NAME"))
         Assert.Equal(104000000.0, written.Rows(0)("DSK_TTOTL"))
+
+        ' Values longer than their field, such as dates, are cut to it, so every record keeps its
+        ' length; each field's line shows its own decimals.
+        Load("TYPES.DBF")
+        Assert.Contains("AMOUNT -  N  -  10  -  2 - ", Converter.MyCombobox3.Items(4).ToString)
+        Ui.Run(Sub() Converter.Button2.PerformClick(), Ui.Answer(DialogResult.OK))
+        Dim bytes As Byte() = File.ReadAllBytes(target)
+        Assert.Equal(BitConverter.ToInt16(bytes, 8) + 2 * BitConverter.ToInt16(bytes, 10), bytes.Length)
     End Sub
 
     <Fact>

@@ -46,8 +46,10 @@ Public Class MainWindowTests
         Assert.Equal("", Editor.btn_filename.Text)
         Assert.False(Editor.BtnSaveDOSDBFFile.Enabled)
         Ui.Run(Sub() Editor.txt_Search.Text = "نامور")
-        Main.Open(other)
+        Main.Open(Main.CopyOf("TYPES.DBF", "LIST.DBF"))
         Assert.Equal("/2", Editor.lbl_tedad.Text)
+        ' Each field's line shows its own decimals, not those of a file opened before.
+        Assert.Contains("AMOUNT -  N  -  10  -  2 - ", Editor.MyCombobox3.Items(4).ToString)
         Assert.Equal("", Editor.txt_Search.Text)
         Assert.False(Editor.btn_edit.Enabled)
     End Sub
@@ -107,6 +109,11 @@ Public Class MainWindowTests
         ' The refused separator leaves one the DOS save can use.
         Dim saved As String = Path.Combine(Main.Folder, "TORROLOR03.DBF")
         Assert.Contains("با تعداد 2 رکورد", Ui.Run(Sub() Editor.BtnSaveDOSDBFFile.PerformClick(), Ui.ChooseFile(saved), Ui.Answer(DialogResult.OK))(1))
+
+        ' A DSKKAR file with fewer fields than the 23 written is refused by both.
+        Main.Open(Main.CopyOf("DSKKAR21.DBF"))
+        Assert.Contains("ساختار فایل اشکال دارد", Ui.Run(Sub() Editor.BtnCSV.PerformClick(), Ui.Answer(DialogResult.OK))(0))
+        Assert.Contains("ساختار فایل اشکال دارد", Ui.Run(Sub() Editor.BtnSaveDOSDBFFile.PerformClick(), Ui.Answer(DialogResult.OK))(0))
     End Sub
 
     <Fact>

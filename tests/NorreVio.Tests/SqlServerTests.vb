@@ -86,5 +86,10 @@ Public Class SqlServerTests
         Ui.Run(Sub() Converter.btn_run_Update.PerformClick(), Ui.ChooseFile(Main.CopyOf("TORROLOR01.DBF")))
         Converter.CustomGrid1.Rows(26).Cells(0).Value = False
         Assert.Contains("تعداد   2  رکورد اضافه شد", Ui.Run(Sub() Converter.Button7.PerformClick(), Ui.TypeInto("Unticked"), Ui.Answer(DialogResult.OK))(1))
+
+        ' Fields of a type with no SQL Server column (time, date, float) are left out of the table.
+        Ui.Run(Sub() Converter.btn_run_Update.PerformClick(), Ui.ChooseFile(Main.CopyOf("TYPES.DBF")))
+        Converter.CustomGrid1.Rows(2).Cells(0).Value = True
+        Assert.Contains("تعداد   2  رکورد اضافه شد", Ui.Run(Sub() Converter.Button7.PerformClick(), Ui.TypeInto("Types"), Ui.Answer(DialogResult.OK))(1))
     End Sub
 End Class
