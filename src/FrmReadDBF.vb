@@ -1180,7 +1180,7 @@ Public Class FrmReadDBF
 
                 DataGridView1.DataSource = ds
                 dt = ds.Tables("Stocks")
-                RecCount = ds.Tables("Stocks").Rows.Count
+                RecCount = dt.Rows.Count
                 DataGridView1.DataMember = "Stocks"
                 obj_oledb_connect.Close()
             Catch ex As Exception
